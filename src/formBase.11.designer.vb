@@ -1,0 +1,54 @@
+Partial Public Class formBase
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents lblchk2 As System.Windows.Forms.Label
+    Friend WithEvents txtWaitAck As System.Windows.Forms.TextBox
+    Friend WithEvents Label100 As System.Windows.Forms.Label
+    Friend WithEvents txtWaitConn As System.Windows.Forms.TextBox
+    Friend WithEvents Label101 As System.Windows.Forms.Label
+    Friend WithEvents txtWaitIP As System.Windows.Forms.TextBox
+    Friend WithEvents Label102 As System.Windows.Forms.Label
+    Friend WithEvents txtTelef4 As System.Windows.Forms.TextBox
+    Friend WithEvents Label104 As System.Windows.Forms.Label
+    Friend WithEvents txtPort2 As System.Windows.Forms.TextBox
+    Friend WithEvents Label112 As System.Windows.Forms.Label
+    Friend WithEvents txtPort1 As System.Windows.Forms.TextBox
+    Friend WithEvents Label113 As System.Windows.Forms.Label
+    Friend WithEvents txtRetryCommand As System.Windows.Forms.TextBox
+    Friend WithEvents Label114 As System.Windows.Forms.Label
+    Friend WithEvents txtNextCommand As System.Windows.Forms.TextBox
+    Friend WithEvents txtFiltraMovimento As System.Windows.Forms.TextBox
+    Friend WithEvents Label116 As System.Windows.Forms.Label
+    Friend WithEvents txtReset As System.Windows.Forms.TextBox
+    Friend WithEvents Label117 As System.Windows.Forms.Label
+    Friend WithEvents txtLoopModem As System.Windows.Forms.TextBox
+    Friend WithEvents lblchk1 As System.Windows.Forms.Label
+    Friend WithEvents txtSms30g As System.Windows.Forms.TextBox
+    Friend WithEvents Label119 As System.Windows.Forms.Label
+    Friend WithEvents txtSms24h As System.Windows.Forms.TextBox
+    Friend WithEvents Label120 As System.Windows.Forms.Label
+    Friend WithEvents txtSms4h As System.Windows.Forms.TextBox
+    Friend WithEvents Label121 As System.Windows.Forms.Label
+    Friend WithEvents txtKeepAlive As System.Windows.Forms.TextBox
+    Friend WithEvents Label122 As System.Windows.Forms.Label
+    Friend WithEvents chkOption1 As System.Windows.Forms.CheckBox
+    Friend WithEvents btnCloseServer As System.Windows.Forms.Button
+    Friend WithEvents btnCallServer As System.Windows.Forms.Button
+    Friend WithEvents btnSleepOFF As System.Windows.Forms.Button
+    Friend WithEvents btnSleepON As System.Windows.Forms.Button
+    Friend WithEvents btnLoopOFF As System.Windows.Forms.Button
+    Friend WithEvents btnLoopON As System.Windows.Forms.Button
+    Friend WithEvents btnTranspOFF As System.Windows.Forms.Button
+    Friend WithEvents btnResetModem As System.Windows.Forms.Button
+    Friend WithEvents txtToModem As System.Windows.Forms.TextBox
+    Friend WithEvents chkCrLf As System.Windows.Forms.CheckBox
+    Friend WithEvents btnSndToModem As System.Windows.Forms.Button
+    Friend WithEvents Label149 As System.Windows.Forms.Label
+    Friend WithEvents txtVersionProduct As System.Windows.Forms.TextBox
+    Friend WithEvents btnCriptaFile As System.Windows.Forms.Button
+    Friend WithEvents txtVolume As System.Windows.Forms.TextBox
+    Friend WithEvents Label152 As System.Windows.Forms.Label
+    Friend WithEvents txtIntensita As System.Windows.Forms.TextBox
+    Friend WithEvents Label151 As System.Windows.Forms.Label
+    Friend WithEvents chkWithBeep As System.Windows.Forms.CheckBox
+End Class
