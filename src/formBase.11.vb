@@ -14,6 +14,7 @@ Partial Public Class formBase
 
     Public Sub New()
         InitializeComponent()
+        CreaOggetti()
     End Sub
 
     Private Sub ReadEvents()
@@ -167,7 +168,7 @@ Partial Public Class formBase
         txtImei.Text = txtImeiModem.Text
     End Sub
 
-    Private Sub pictureOff_Local_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pictureOff_Local.Click, pictureOn_Local.Click
+    Private Sub pictureOff_Local_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pictureOff_Local.Click, pictureOn_Local.Click, tsMnuSerialeLocale.Click
         SetSerialParam(typeSerial.locale, Me.SerialPortLocal)
     End Sub
 

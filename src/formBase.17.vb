@@ -25,12 +25,12 @@ Partial Class formBase
     Public Delegate Sub InFront(ByVal myobj As Object)
     Public Delegate Function IncrPgb(ByVal myobj As Object, ByVal val As Integer) As Boolean
     Public Delegate Function NotView(ByVal myObj As Object, ByVal YesOrNot As Boolean) As Boolean
-    Friend Delegate Sub PktNewCircleEventHandler(ByVal radius As Integer, ByVal x As Double, ByVal y As Double)
-    Friend Delegate Sub PktNewPolyEventHandler(ByVal polAr As clsArray.latlng())
-    Friend Delegate Sub PktNewRectangleEventHandler(ByVal x1 As Double, ByVal y1 As Double, ByVal x2 As Double, ByVal y2 As Double)
+    Public Delegate Sub PktNewCircleEventHandler(ByVal radius As Integer, ByVal x As Double, ByVal y As Double)
+    Public Delegate Sub PktNewPolyEventHandler(ByVal polAr As clsArray.latlng())
+    Public Delegate Sub PktNewRectangleEventHandler(ByVal x1 As Double, ByVal y1 As Double, ByVal x2 As Double, ByVal y2 As Double)
     Public Delegate Function RdLoc() As String
-    Friend Delegate Sub SndPointEventHandler(ByVal x1 As String, ByVal y1 As String)
-    Friend Delegate Sub SndTraceEventHandler(ByVal LatLng As clsArray.latlng())
+    Public Delegate Sub SndPointEventHandler(ByVal x1 As String, ByVal y1 As String)
+    Public Delegate Sub SndTraceEventHandler(ByVal LatLng As clsArray.latlng())
     Public Delegate Sub TbPg(ByVal myObj As Object)
     Public Delegate Function WrDelBkColor(ByVal myObj As Object) As Boolean
     ''' <summary>
@@ -48,7 +48,7 @@ Partial Class formBase
     ''' buf is passed ByVal, but an array is a reference, so the bound method can still change the
     ''' caller's bytes.
     ''' </summary>
-    Friend Delegate Sub WriteRequestEventHandler(ByVal action As MelteTra.myGlobal.ActionCOM, ByVal buf As Byte(), ByVal FirstChar As Boolean, ByVal Addtime As Boolean, ByVal mRecv As Boolean)
+    Public Delegate Sub WriteRequestEventHandler(ByVal action As MelteTra.myGlobal.ActionCOM, ByVal buf As Byte(), ByVal FirstChar As Boolean, ByVal Addtime As Boolean, ByVal mRecv As Boolean)
     Public Delegate Function dWrTxtBx(ByVal myObj As Object, ByVal msg As String) As String
     Public Delegate Sub evCloseBaseEventHandler()
     Public Delegate Sub evReadEventsEventHandler()

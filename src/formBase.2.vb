@@ -50,7 +50,7 @@ Partial Public Class formBase
 
                     Dim pippo As String = s.ToString()
 
-                    If typeCom = typeSerial.Local Then
+                    If typeCom = typeSerial.locale Then
                         lbl_Warning.Text += "Ultima porta utilizzata: " + s.ToString() + " "
                     Else
                         lbl_Warning.Text += "Default Modem: " + s.ToString() + " "
@@ -68,7 +68,7 @@ Partial Public Class formBase
 
                         Serial.OpenComPort()
                         stup = True
-                        If typeCom = typeSerial.Local Then
+                        If typeCom = typeSerial.locale Then
                             pictureOn_Local.BringToFront()
                             localComOpen = True
                         End If

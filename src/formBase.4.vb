@@ -14,7 +14,7 @@ Partial Public Class formBase
         ' designer resizes these columns. The fixed indexes 0 to 3 assume the list starts with no
         ' columns, so this routine should run only once.
         With lswLog
-            .View = View.Details
+            .View = System.Windows.Forms.View.Details
             .GridLines = True
             .Columns.Add("Code")
             .Columns(0).Width = lblCode.Width
@@ -33,7 +33,7 @@ Partial Public Class formBase
             ' inserting a column, keep each Add and its n += 1 together. The last index here is
             ' 15.
             Dim n As Integer = 0
-            .View = View.Details
+            .View = System.Windows.Forms.View.Details
             .GridLines = True
             .Columns.Add("N.")
             .Columns(n).Width = lblNumber.Width
@@ -111,7 +111,7 @@ Partial Public Class formBase
             ' modelArray must already be allocated before this runs. The logger branch writes
             ' slots 0 to 11 and the other branch writes slots 12 to 14, so an array that is too
             ' short throws here.
-            If TypeDevice = AeTypeDevice._cLogger Then
+            If TypeDevice = myGlobal.TypeDevice.Radio Then
                 .Add("PKTAe-MVHF  Pocket Radio Mono VHF")
                 modelArray(0) = 0
                 .Add("PKTAe-MUHF  Pocket Radio Mono UHF")

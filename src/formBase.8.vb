@@ -32,7 +32,7 @@ Partial Public Class formBase
 		' Cleared first so tab changes are not blocked by an earlier validation error.
 		CancelTab = False
 
-		CleanErrorList(listTextError, defaultTextColor)
+		Mix.CleanErrorList(listTextError, defaultTextColor)
 		Dim ix As Integer
 		ix = TabControl1.SelectedIndex
 
@@ -46,19 +46,19 @@ Partial Public Class formBase
 	End Sub
 
 	Private Sub txtFTX1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
-		e.Handled = chkSingle(e.KeyChar, separator)
+		e.Handled = Mix.chkSingle(e.KeyChar, separator)
 	End Sub
 
 	Private Sub txtAngle_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtTimeLock.KeyPress, txtTimeInclination.KeyPress, txtPreAlarm.KeyPress, txtAngle.KeyPress, txtTimeVibra.KeyPress, txtGreenOffservice.KeyPress, txtToggleP2P3.KeyPress, txtFilterSmall.KeyPress, txtGreenToggleP2P3.KeyPress, txtTimeReboot.KeyPress, txtDoubleClickTime.KeyPress, txtFliccker.KeyPress, txtGreenOnToggleP2P3.KeyPress, txtGreenOffToggleP2P3.KeyPress, txtRedOnPreAll.KeyPress, txtGreenONservice.KeyPress, txtRedOffPreAll.KeyPress, txtGreenToggleP1P4.KeyPress, txtSerialProduct.KeyPress, txtInManGround.KeyPress, txtInService.KeyPress, txtRipristino.KeyPress, txtVALIDITY.KeyPress, txtCheckCHECK.KeyPress, txtRetryCall.KeyPress, txtRetryCacheVeloce.KeyPress, txtWaitAck.KeyPress, txtWaitConn.KeyPress, txtWaitIP.KeyPress, txtRetryCommand.KeyPress, txtNextCommand.KeyPress, txtFiltraMovimento.KeyPress, txtReset.KeyPress, txtLoopModem.KeyPress, txtSms30g.KeyPress, txtSms24h.KeyPress, txtSms4h.KeyPress, txtKeepAlive.KeyPress, txtVolume.KeyPress, txtAllerta.KeyPress, txtNumberBeep.KeyPress, txtFreqNota.KeyPress, txtTrackPosition.KeyPress, txtMaxTrackTime.KeyPress, txtReactMove.KeyPress, txtRetryAlarm.KeyPress, txtUscita.KeyPress, txtIngresso.KeyPress
 
 		' A True result sets Handled, which drops the key.
-		e.Handled = chkNumber(e.KeyChar)
+		e.Handled = Mix.chkNumber(e.KeyChar)
 	End Sub
 
 
 
 	Private Sub txtToff1_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtId1.KeyPress, txtToff1.KeyPress, txtTon1.KeyPress, txtId8.KeyPress, txtToff8.KeyPress, txtTon8.KeyPress, txtId7.KeyPress, txtToff7.KeyPress, txtTon7.KeyPress, txtId6.KeyPress, txtToff6.KeyPress, txtTon6.KeyPress, txtId5.KeyPress, txtToff5.KeyPress, txtTon5.KeyPress, txtId4.KeyPress, txtToff4.KeyPress, txtTon4.KeyPress, txtId3.KeyPress, txtToff3.KeyPress, txtTon3.KeyPress, txtId2.KeyPress, txtToff2.KeyPress, txtTon2.KeyPress
-		e.Handled = chkNumber(e.KeyChar)
+		e.Handled = Mix.chkNumber(e.KeyChar)
 
 	End Sub
 
@@ -211,7 +211,7 @@ Partial Public Class formBase
 
 	Private Sub txtIdProduct_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtIdProduct.KeyPress
 		' A True result sets Handled, which drops the key.
-		e.Handled = chkHex(e.KeyChar)
+		e.Handled = Mix.chkHex(e.KeyChar)
 	End Sub
 
 	Private Sub TabControl1_Selecting(ByVal sender As Object, ByVal e As System.Windows.Forms.TabControlCancelEventArgs) Handles TabControl1.Selecting
@@ -504,7 +504,7 @@ Partial Public Class formBase
 		Dim namebase As String
 		Dim strPar As String
 		Dim nreg As UInteger
-		strPar = DefaultBytesToString(TxBuf)
+		strPar = Mix.DefaultBytesToString(TxBuf)
 		' Continues only when the database window could be closed.
 		If CloseFormDb() Then
 			If strPar Is Nothing Then
@@ -620,7 +620,7 @@ Partial Public Class formBase
 				buf(2) = 13
 				buf(3) = 10
 				If Not evMonitor.IsDisposed Then
-					RaiseEvent WriteRequest(ActionCOM.Append, buf, False, True, False)
+					RaiseEvent WriteRequest(myGlobal.ActionCOM.Append, buf, False, True, False)
 				End If
 				SerialPortLocal.WriteToComPort(buf, 4)
 				If sender Is btnVibra Then
@@ -646,9 +646,9 @@ Partial Public Class formBase
 			' The command bytes are echoed to the monitor window only while it is not disposed,
 			' then sent to the port.
 			ReDim buf(0 To strcmd.Length - 1)
-			DefaultStringToByte(strcmd, buf)
+			Mix.DefaultStringToByte(strcmd, buf)
 			If Not evMonitor.IsDisposed Then
-				RaiseEvent WriteRequest(ActionCOM.Append, buf, False, True, False)
+				RaiseEvent WriteRequest(myGlobal.ActionCOM.Append, buf, False, True, False)
 			End If
 			SerialPortLocal.WriteLine(strcmd)
 			If sendVolume Then
@@ -683,9 +683,9 @@ Partial Public Class formBase
 
 		' An empty box without CR LF gives a zero-length buffer.
 		ReDim buf(0 To strcmd.Length - 1)
-		DefaultStringToByte(strcmd, buf)
+		Mix.DefaultStringToByte(strcmd, buf)
 		If Not evMonitor.IsDisposed Then
-			RaiseEvent WriteRequest(ActionCOM.Append, buf, False, True, False)
+			RaiseEvent WriteRequest(myGlobal.ActionCOM.Append, buf, False, True, False)
 		End If
 
 		SerialPortLocal.WriteLine(strcmd)

@@ -749,7 +749,9 @@ Partial Public Class formBase
             defaultPar.INDICEMAPPA = defaultPar.INDICEMAPPAGPRS
         End If
 
-        InitTabPage(Param:=defaultPar)
+        InitTabPage(myObj:=defaultPar)
+        ' Under Mono the page shown follows the index only when the index changes.
+        TabControl1.SelectedIndex = 1
         TabControl1.SelectedIndex = 0
         KeyPreview = True
 
