@@ -10,7 +10,9 @@ Public NotInheritable Class Programma
     Public ReadOnly Form As Global.MelteTra.formBase
     Private ReadOnly filoUi As Thread
 
-    Public Sub New()
+    ''' <param name="azzera">Starts from the settings' defaults, as on a first start.</param>
+    Public Sub New(Optional ByVal azzera As Boolean = True)
+        If azzera Then Global.MelteTra.My.MySettings.Default.Reset()
         filoUi = New Thread(Sub() Global.MelteTra.My.MyApplication.Main(New String() {}))
         filoUi.SetApartmentState(ApartmentState.STA)
         filoUi.IsBackground = True
@@ -22,9 +24,9 @@ Public NotInheritable Class Programma
     End Sub
 
     ''' <summary>An open, shown form of the given type, or Nothing.</summary>
-    Public Shared Function Aperta(Of T As Form)() As T
+    Public Shared Function Aperta(Of T As Form)(Optional ByVal filtro As Func(Of T, Boolean) = Nothing) As T
         Try
-            Return Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(f) f.IsHandleCreated AndAlso Not f.IsDisposed)
+            Return Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(f) f.IsHandleCreated AndAlso Not f.IsDisposed AndAlso f.Visible AndAlso (filtro Is Nothing OrElse filtro(f)))
         Catch ex As InvalidOperationException
             Return Nothing
         End Try
@@ -32,6 +34,11 @@ Public NotInheritable Class Programma
 
     Public Sub Ui(ByVal azione As Action)
         Form.Invoke(azione)
+    End Sub
+
+    ''' <summary>For actions that open a modal window: does not wait for them.</summary>
+    Public Sub UiAsync(ByVal azione As Action)
+        Form.BeginInvoke(azione)
     End Sub
 
     Public Function Ui(Of T)(ByVal funzione As Func(Of T)) As T
@@ -44,9 +51,36 @@ Public NotInheritable Class Programma
         Do
             Dim v As T = funzione()
             If v IsNot Nothing AndAlso Not v.Equals(False) Then Return v
-            If Date.Now > fine Then Throw New TimeoutException("condizione non raggiunta")
+            If Date.Now > fine Then Throw New TimeoutException("condizione non raggiunta; finestre: " & Finestre())
             Thread.Sleep(50)
         Loop
+    End Function
+
+    ''' <summary>
+    ''' Waits for a message box whose text holds the given words, answers it and gives its text.
+    ''' </summary>
+    Public Shared Function Messaggio(ByVal contiene As String, ByVal risposta As DialogResult, Optional ByVal ms As Integer = 10000) As String
+        Dim testo As String = Nothing
+        Dim box As Form = Attendi(Function()
+                                      Dim f As Form = Aperta(Of Form)(Function(x) x.GetType().Name = "MessageBoxForm" AndAlso TestoBox(x).Contains(contiene))
+                                      If f IsNot Nothing Then testo = TestoBox(f)
+                                      Return f
+                                  End Function, ms)
+        box.Invoke(New Action(Sub() box.DialogResult = risposta))
+        Attendi(Function() box.IsDisposed OrElse Not box.Visible)
+        Return testo
+    End Function
+
+    Private Shared Function Finestre() As String
+        Try
+            Return String.Join(" | ", Application.OpenForms.Cast(Of Form).Select(Function(f) f.GetType().Name & If(f.GetType().Name = "MessageBoxForm", ": " & TestoBox(f), "")))
+        Catch ex As Exception
+            Return ex.Message
+        End Try
+    End Function
+
+    Private Shared Function TestoBox(ByVal f As Form) As String
+        Return CStr(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f))
     End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose

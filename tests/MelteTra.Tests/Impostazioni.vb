@@ -1,0 +1,2 @@
+' The tests drive one program window at a time.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
