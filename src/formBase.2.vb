@@ -706,6 +706,7 @@ Partial Public Class formBase
             System.Array.Copy(buf, ixsource, TmpImg2, 0, nMODEL)
 
             trg2.IMEI = System.Text.Encoding.UTF8.GetString(TmpImg2)
+            trg2.TrimAtNul()
 
             result = True
 

@@ -857,6 +857,7 @@ Partial Public Class formBase
                     .SETMICROPHONE = ""
                     ixsource += 34
                 End If
+                .TrimAtNul()
                 ' ipPKT is always True here, because the False case returned before the Try.
                 Return ipPKT
             Catch ex As Exception

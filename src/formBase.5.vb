@@ -32,12 +32,13 @@ Partial Public Class formBase
                 With myObj
                     'campo modello
                     Dim nameDevice As String = CType([Enum].GetName(GetType(myGlobal.Model), .MODEL), String)
-                    ' FindString returns -1 when no item starts with the enum name. A
+                    ' The items spell the enum name with a dash after its fifth letter (PKTAeGEOT is
+                    ' "PKTAe-GEOT ..."). FindString returns -1 when no item starts with it. A
                     ' SelectedIndex of -1 clears the selection, and converting -1 to UInt32 below
                     ' overflows, so the Catch falls back to the first model. With an empty list
                     ' the fallback throws as well and the outer Catch ends the fill.
                     Try
-                        cbModel.SelectedIndex = cbModel.FindString(nameDevice)
+                        cbModel.SelectedIndex = cbModel.FindString(nameDevice.Insert(5, "-"))
                         ' -1 does not fit in UInt32, and the OverflowException is what sends an
                         ' unknown model to the fallback.
                         Dim indice As UInt32 = cbModel.SelectedIndex

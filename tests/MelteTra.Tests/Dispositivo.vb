@@ -36,6 +36,12 @@ Public NotInheritable Class Dispositivo
         End Get
     End Property
 
+    ''' <summary>The device goes silent; the line stays.</summary>
+    Public Sub Spegni()
+        standIn.Kill()
+        standIn.WaitForExit(5000)
+    End Sub
+
     ''' <summary>The repository's root, found upward from the test assembly.</summary>
     Public Shared Function Radice() As String
         Dim d As String = AppDomain.CurrentDomain.BaseDirectory

@@ -10,9 +10,12 @@ Public NotInheritable Class Programma
     Public ReadOnly Form As Global.MelteTra.formBase
     Private ReadOnly filoUi As Thread
 
-    ''' <param name="azzera">Starts from the settings' defaults, as on a first start.</param>
+    ''' <param name="azzera">Starts with no port chosen, as on a first start.</param>
     Public Sub New(Optional ByVal azzera As Boolean = True)
-        If azzera Then Global.MelteTra.My.MySettings.Default.Reset()
+        If azzera Then
+            Global.MelteTra.My.MySettings.Default.LocalComPort = ""
+            Global.MelteTra.My.MySettings.Default.LocalOpenComOnStartUp = False
+        End If
         filoUi = New Thread(Sub() Global.MelteTra.My.MyApplication.Main(New String() {}))
         filoUi.SetApartmentState(ApartmentState.STA)
         filoUi.IsBackground = True
@@ -82,6 +85,32 @@ Public NotInheritable Class Programma
     Private Shared Function TestoBox(ByVal f As Form) As String
         Return CStr(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f))
     End Function
+
+    ''' <summary>Opens the device's port through "COM -> Seriale Locale".</summary>
+    Public Sub ApriPorta()
+        UiAsync(Sub() Form.tsMnuSerialeLocale.PerformClick())
+        Dim dlg As MelteTra.formPortSetting = Attendi(Function() Aperta(Of MelteTra.formPortSetting)())
+        Ui(Sub()
+               dlg.cmbPort.SelectedItem = Dispositivo.Porta
+               dlg.btnOK.PerformClick()
+           End Sub)
+        Attendi(Function() dlg.IsDisposed OrElse Not dlg.Visible)
+    End Sub
+
+    ''' <summary>
+    ''' "Leggi Parametri", up to the message of a read that succeeded and the buttons given back
+    ''' when the read's timer ends.
+    ''' </summary>
+    Public Sub LeggiParametri()
+        Ui(Sub() Form.btnRead.PerformClick())
+        Attendi(Function() Ui(Function() Form.lbl_Warning.Text).Contains("Lettura completata correttamente"))
+        Attendi(Function() Ui(Function() Form.btnRead.Enabled And Form.btnWrite.Enabled))
+    End Sub
+
+    ''' <summary>Raises a control's event as the user would, through its protected On... method.</summary>
+    Public Shared Sub Evento(ByVal controllo As Control, ByVal metodo As String, ByVal argomento As EventArgs)
+        controllo.GetType().GetMethod(metodo, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(controllo, New Object() {argomento})
+    End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
         Try
