@@ -463,6 +463,7 @@ Partial Public Class formBase
                         result = CopyEepromToMyObject(buf, downloadedEEPROM, 14)
                         WrWarn("Lettura eeprom completata!")
                         ReadOK = True
+                        eepromReaded = True
                         EnableBtn(btnWriteEeprom)
                     End If
 

@@ -154,12 +154,8 @@ Public Class ParametriTest
     Public Sub LeggiImei_EConfermaImei()
         Using d As New Dispositivo("--imei", "490154203237518"), p As New Programma
             p.ApriPorta()
-            p.Ui(Sub()
-                     p.Form.txtMyPassword.Text = "YOUR_MASTER_PASSWORD"
-                     Programma.Evento(p.Form.txtMyPassword, "OnDoubleClick", EventArgs.Empty)
-                     p.Form.TabControl1.SelectedTab = p.Form.TabPage10
-                     p.Form.btnReadImei.PerformClick()
-                 End Sub)
+            p.Sblocca()
+            p.Ui(Sub() p.Form.btnReadImei.PerformClick())
             Programma.Attendi(Function() p.Ui(Function() p.Form.txtImeiModem.Text) = "490154203237518")
             p.Ui(Sub() p.Form.btnConfirmIMEI.PerformClick())
             Assert.Equal("490154203237518", p.Ui(Function() p.Form.txtImei.Text))

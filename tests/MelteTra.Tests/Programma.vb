@@ -107,6 +107,15 @@ Public NotInheritable Class Programma
         Attendi(Function() Ui(Function() Form.btnRead.Enabled And Form.btnWrite.Enabled))
     End Sub
 
+    ''' <summary>The production unlock: the password typed in the hidden box, then a double click.</summary>
+    Public Sub Sblocca()
+        Ui(Sub()
+               Form.txtMyPassword.Text = "YOUR_MASTER_PASSWORD"
+               Evento(Form.txtMyPassword, "OnDoubleClick", EventArgs.Empty)
+               Form.TabControl1.SelectedTab = Form.TabPage10
+           End Sub)
+    End Sub
+
     ''' <summary>Raises a control's event as the user would, through its protected On... method.</summary>
     Public Shared Sub Evento(ByVal controllo As Control, ByVal metodo As String, ByVal argomento As EventArgs)
         controllo.GetType().GetMethod(metodo, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(controllo, New Object() {argomento})
