@@ -294,7 +294,8 @@ Partial Public Class formBase
             For j = 0 To 8
                 If MyBuf(j) = 58 Then MyBuf(j) = 44
             Next
-            strevento(3) = Encoding.UTF8.GetString(MyBuf)
+            ' Each text ends at its terminating zero; MyBuf is longer and keeps older digits after it.
+            strevento(3) = Encoding.UTF8.GetString(MyBuf).Split(ChrW(0))(0)
 
             MyBuf(0) = (((ImageEvents(ixImg + 24) And &HF0) >> 4) + &H30)
             MyBuf(1) = ((ImageEvents(ixImg + 24) And nMODEL) + &H30)
@@ -312,7 +313,7 @@ Partial Public Class formBase
             Next
 
 
-            strevento(4) = Encoding.UTF8.GetString(MyBuf)
+            strevento(4) = Encoding.UTF8.GetString(MyBuf).Split(ChrW(0))(0)
 
             strevento(6) = "NO"
             ' Byte 2 packs three yes/no flags (&H20, &H40, &H8). Its low three bits hold a field
@@ -367,7 +368,7 @@ Partial Public Class formBase
             For j = 0 To 5
                 If MyBuf(j) = 58 Then MyBuf(j) = 44
             Next
-            strevento(5) = Encoding.UTF8.GetString(MyBuf)
+            strevento(5) = Encoding.UTF8.GetString(MyBuf).Split(ChrW(0))(0)
 
             MyBuf(0) = ImageEvents(ixImg + 5)
             MyBuf(1) = ImageEvents(ixImg + 6)
