@@ -148,7 +148,7 @@ Partial Public Class formBase
                     myPath.polyArray(iy).mlat = pLat
                     myPath.polyArray(iy).mlng = pLng
                     iy += 1
-                    rawTrace(iy) = CInt(lswMyEv.Items(ix).SubItems(0).Text)
+                    rawTrace(iy) = ix
                 End If
             Next
 

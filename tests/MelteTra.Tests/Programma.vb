@@ -123,6 +123,12 @@ Public NotInheritable Class Programma
 
     Public Sub Dispose() Implements IDisposable.Dispose
         Try
+            ' The program's other windows go first: its thread ends with the main form.
+            Form.Invoke(New Action(Sub()
+                                       For Each f As Form In Application.OpenForms.Cast(Of Form).Where(Function(x) x IsNot Form).ToList()
+                                           f.Close()
+                                       Next
+                                   End Sub))
             Form.BeginInvoke(New Action(Sub() Form.Close()))
         Catch ex As Exception
         End Try
