@@ -107,6 +107,23 @@ Public NotInheritable Class Programma
         Attendi(Function() Ui(Function() Form.btnRead.Enabled And Form.btnWrite.Enabled))
     End Sub
 
+    ''' <summary>Chooses a file in the open-file dialog the program shows.</summary>
+    Public Shared Sub ScegliFile(ByVal percorso As String)
+        Dim dlg As Form = Attendi(Function() Aperta(Of Form)(Function(f) f.GetType().Name = "DialogForm"))
+        dlg.Invoke(New Action(Sub()
+                                  Dim tutti As New List(Of Control)
+                                  Dim visita As Action(Of Control) = Sub(c)
+                                                                         tutti.Add(c)
+                                                                         For Each figlio As Control In c.Controls
+                                                                             visita(figlio)
+                                                                         Next
+                                                                     End Sub
+                                  visita(dlg)
+                                  tutti.OfType(Of ComboBox).First(Function(c) c.DropDownStyle <> ComboBoxStyle.DropDownList).Text = percorso
+                                  tutti.OfType(Of Button).First(Function(b) b.Text.Contains("Open")).PerformClick()
+                              End Sub))
+    End Sub
+
     ''' <summary>The production unlock: the password typed in the hidden box, then a double click.</summary>
     Public Sub Sblocca()
         Ui(Sub()
