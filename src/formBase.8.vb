@@ -274,8 +274,8 @@ Partial Public Class formBase
 	Private Function CloseFormDb() As Boolean
 		Try
 
-			' If evDB was never created, reading IsDisposed throws and the result is False.
-			If Not evDB.IsDisposed Then
+			' A window never opened has nothing to close.
+			If Not IsNothing(evDB) AndAlso Not evDB.IsDisposed Then
 				evDB.Close()
 			End If
 			CloseFormDb = True

@@ -36,7 +36,10 @@ Public NotInheritable Class Programma
     End Function
 
     Public Sub Ui(ByVal azione As Action)
-        Form.Invoke(azione)
+        Ui(Function()
+               azione()
+               Return True
+           End Function)
     End Sub
 
     ''' <summary>For actions that open a modal window: does not wait for them.</summary>
@@ -44,8 +47,11 @@ Public NotInheritable Class Programma
         Form.BeginInvoke(azione)
     End Sub
 
+    ''' <summary>Runs on the program's thread; a window left open there fails the test.</summary>
     Public Function Ui(Of T)(ByVal funzione As Func(Of T)) As T
-        Return CType(Form.Invoke(funzione), T)
+        Dim r As IAsyncResult = Form.BeginInvoke(funzione)
+        If Not r.AsyncWaitHandle.WaitOne(30000) Then Throw New TimeoutException("finestra in attesa: " & Finestre())
+        Return CType(Form.EndInvoke(r), T)
     End Function
 
     ''' <summary>Polls until the function gives a value other than Nothing/False.</summary>
