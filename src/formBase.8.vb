@@ -264,7 +264,7 @@ Partial Public Class formBase
 #Region "FORM LOG AND SERVICE ROUTINE"
 
 
-	Private Sub me_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+	Private Sub me_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
 
 		If e.KeyCode = Keys.Space Then
 			e.Handled = True
@@ -475,7 +475,7 @@ Partial Public Class formBase
 #End Region
 #Region "Routine di TEST interno"
 
-	Private Sub TimerTest_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+	Private Sub TimerTest_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimerTest.Tick
 		Dim lvi As ListViewItem
 		lvi = New ListViewItem(serialNum.ToString)
 

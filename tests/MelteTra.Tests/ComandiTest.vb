@@ -1,0 +1,83 @@
+Public Class ComandiTest
+
+    <Fact>
+    Public Sub LaProduzioneSiSbloccaSoloConLaPassword()
+        Using p As New Programma
+            p.Ui(Sub()
+                     p.Form.txtMyPassword.Text = "admin"
+                     Programma.Evento(p.Form.txtMyPassword, "OnDoubleClick", EventArgs.Empty)
+                 End Sub)
+            Assert.False(p.Ui(Function() p.Form.TabControl1.TabPages.Contains(p.Form.TabPage10)))
+            Assert.False(p.Ui(Function() p.Form.tsmnu_openMonitor.Available))
+            Assert.Equal("", p.Ui(Function() p.Form.txtMyPassword.Text))
+            p.Sblocca()
+            Assert.True(p.Ui(Function() p.Form.TabControl1.TabPages.Contains(p.Form.TabPage10)))
+            Assert.True(p.Ui(Function() p.Form.tsmnu_openMonitor.Available))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub IComandiDiTestVannoAlDispositivoELaRispostaSiVede()
+        Using d As New Dispositivo, p As New Programma
+            p.ApriPorta()
+            ' Before any read a command is not sent.
+            p.Ui(Sub()
+                     p.Form.txtToModem.Text = "PRIMA"
+                     p.Form.btnSndToModem.PerformClick()
+                 End Sub)
+            p.LeggiParametri()
+            p.Sblocca()
+            p.Ui(Sub()
+                     p.Form.TabControl2.SelectedTab = p.Form.TabPage6
+                     p.Form.btnFeedbON.PerformClick()
+                 End Sub)
+            Assert.False(p.Ui(Function() p.Form.pnlTEST.Enabled))
+            Programma.Attendi(Function() p.Ui(Function() p.Form.lblFeedback.Text).StartsWith("OK XD"))
+            Programma.Attendi(Function() p.Ui(Function() p.Form.pnlTEST.Enabled))
+
+            p.Ui(Sub()
+                     p.Form.TabControl1.SelectedTab = p.Form.TabPage3
+                     p.Form.btnBuzzer.PerformClick()
+                     p.Form.btnVibra.PerformClick()
+                     p.Form.TabControl1.SelectedTab = p.Form.TabPage10
+                     p.Form.TabControl2.SelectedTab = p.Form.TabPage8
+                     p.Form.btnTxTest.PerformClick()
+                     p.Form.txtToModem.Text = "AT+CSQ"
+                     p.Form.chkCrLf.Checked = True
+                     p.Form.btnSndToModem.PerformClick()
+                 End Sub)
+            Programma.Attendi(Function() d.Uscita.Contains("<- AT+CSQ ->"))
+            Dim comandi As String() = d.Uscita.Split(ChrW(10)).Where(Function(r) r.StartsWith("<- ") And Not r.Contains("PARA")).Select(Function(r) r.Split(" "c)(1)).ToArray()
+            Assert.Equal({"XD", "N-1", "C0", "vibra", "V0", "t5", "AT+CSQ"}, comandi)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub IlMonitorMostraIlTrafficoEInviaUnaRiga()
+        Using d As New Dispositivo, p As New Programma
+            p.ApriPorta()
+            p.LeggiParametri()
+            p.Sblocca()
+            p.Ui(Sub() p.Form.tsmnu_openMonitor.PerformClick())
+            Dim m As MelteTra.formSerialMonitor = Programma.Attendi(Function() Programma.Aperta(Of MelteTra.formSerialMonitor)())
+            p.Ui(Sub()
+                     m.txtMsgSnd.Text = "XL"
+                     m.chkCrLf.Checked = True
+                     m.btnSend.PerformClick()
+                 End Sub)
+            Programma.Attendi(Function() p.Ui(Function() m.rtbMonitor.Text).Contains("OK XL"))
+            Assert.Contains("Tx: ", p.Ui(Function() m.rtbMonitor.Text))
+            Assert.Contains("Rx: ", p.Ui(Function() m.rtbMonitor.Text))
+            Assert.Contains("<- XL ->", d.Uscita)
+
+            ' In hex the reply shows as its bytes.
+            p.Ui(Sub()
+                     m.chkHex.Checked = True
+                     m.txtMsgSnd.Text = "SL"
+                     m.btnSend.PerformClick()
+                 End Sub)
+            Programma.Attendi(Function() p.Ui(Function() m.rtbMonitor.Text).Contains("4F-4B-20-53-4C"))
+        End Using
+    End Sub
+
+End Class
