@@ -119,7 +119,6 @@ Module Program
 
     Private Sub Blocco(ByVal r() As Byte)
         If r(3) = 0 Then
-            Console.WriteLine("<- firmware end frame, " & firmware.Count & " blocks stored (no reply)")
             If firmwareOut <> "" Then
                 Dim ultimo As Integer = If(firmware.Count = 0, -1, firmware.Keys.Max())
                 Dim immagine((ultimo + 1) * 1536 - 1) As Byte
@@ -131,6 +130,7 @@ Module Program
                 Next
                 File.WriteAllBytes(firmwareOut, immagine)
             End If
+            Console.WriteLine("<- firmware end frame, " & firmware.Count & " blocks stored (no reply)")
             Return
         End If
         Dim numero As Integer = r(5)

@@ -31,7 +31,7 @@ Public Class ArchivioTest
                      p.Form.txtRadius.Text = "1500"
                      p.Form.btnWrite.PerformClick()
                  End Sub)
-            Programma.Messaggio("Vuoi salvare i parametri nel database locale?", DialogResult.Yes)
+            p.FineScrittura(DialogResult.Yes)
             Dim db As MelteTra.formHandleDB = ApriArchivio(p, Nothing)
             Programma.Attendi(Function() Celle(p, db, 1).Length = 1)
             Assert.Equal({"1A2B", "1234", "Cantiere nord"}, {Celle(p, db, 1)(0), Celle(p, db, 2)(0), Celle(p, db, 6)(0)})

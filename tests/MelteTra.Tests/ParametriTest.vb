@@ -116,7 +116,7 @@ Public Class ParametriTest
                      p.Form.txtLOGIN.Text = "ACCESO"
                      p.Form.btnWrite.PerformClick()
                  End Sub)
-            Programma.Messaggio("Vuoi salvare i parametri nel database locale?", DialogResult.No)
+            p.FineScrittura(DialogResult.No)
             Assert.Contains("SCRITTURA COMPLETATA", p.Ui(Function() p.Form.lbl_Warning.Text))
             Assert.Contains("PARA write bank 1", d.Uscita)
             Assert.Contains("PARA write bank 2", d.Uscita)

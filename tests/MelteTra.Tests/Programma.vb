@@ -26,6 +26,13 @@ Public NotInheritable Class Programma
         Ui(Sub() Application.DoEvents())
     End Sub
 
+    ''' <summary>The program has ended: its thread has returned from Main.</summary>
+    Public ReadOnly Property Terminato As Boolean
+        Get
+            Return Not filoUi.IsAlive
+        End Get
+    End Property
+
     ''' <summary>An open, shown form of the given type, or Nothing.</summary>
     Public Shared Function Aperta(Of T As Form)(Optional ByVal filtro As Func(Of T, Boolean) = Nothing) As T
         Try
@@ -139,6 +146,16 @@ Public NotInheritable Class Programma
            End Sub)
     End Sub
 
+    ''' <summary>
+    ''' Answers the question a write asks when it is acknowledged, then lets the reply's handling end
+    ''' (it gives the buttons back, then returns to the idle state) before the next request.
+    ''' </summary>
+    Public Sub FineScrittura(ByVal salva As DialogResult)
+        Messaggio("Vuoi salvare i parametri nel database locale?", salva)
+        Attendi(Function() Ui(Function() Form.btnWrite.Enabled))
+        Thread.Sleep(300)
+    End Sub
+
     ''' <summary>Raises a control's event as the user would, through its protected On... method.</summary>
     Public Shared Sub Evento(ByVal controllo As Control, ByVal metodo As String, ByVal argomento As EventArgs)
         controllo.GetType().GetMethod(metodo, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(controllo, New Object() {argomento})
@@ -147,11 +164,11 @@ Public NotInheritable Class Programma
     Public Sub Dispose() Implements IDisposable.Dispose
         Try
             ' The program's other windows go first: its thread ends with the main form.
-            Form.Invoke(New Action(Sub()
-                                       For Each f As Form In Application.OpenForms.Cast(Of Form).Where(Function(x) x IsNot Form).ToList()
-                                           f.Close()
-                                       Next
-                                   End Sub))
+            Ui(Sub()
+                   For Each f As Form In Application.OpenForms.Cast(Of Form).Where(Function(x) x IsNot Form).ToList()
+                       f.Close()
+                   Next
+               End Sub)
             Form.BeginInvoke(New Action(Sub() Form.Close()))
         Catch ex As Exception
         End Try
