@@ -1,7 +1,8 @@
 ' STAND-IN for the device, not its firmware: a console program on its end of a socat
 ' pseudo-terminal pair that answers every request of the program from the state it keeps
-' (parameter banks, EEPROM, IMEI, event memory, firmware blocks received), as ../../../shared
-' device.md describes the protocol. One line per request goes to standard output.
+' (parameter banks, EEPROM, IMEI, event memory, firmware blocks received), in the frames the
+' program's ReadWriteData and formBase build and expect. One line per request goes to standard
+' output.
 '
 ' DeviceStandIn.exe [--port /dev/ttyS81] [--imei 15digits] [--events file] [--firmware-out file]
 Module Program
