@@ -2,9 +2,10 @@
 ' System.IO.Ports.SerialPort can neither open a pseudo-terminal (setting DTR/RTS fails) nor raise
 ' DataReceived on Linux, so this class, declared in the program's root namespace, is the
 ' SerialPort that clsComPort creates there. It holds only the members clsComPort and formBase
-' use: the port's path is opened with libc (without waiting for a carrier), a thread reads what arrives, Read waits up to
-' ReadTimeout (TimeoutException), DataReceived is raised one at a time while bytes wait, and
-' Write/WriteLine write through. Line settings (bit rate, handshake) are kept but not applied.
+' use: the port's path is opened with libc (without waiting for a carrier), a thread reads what
+' arrives, Read waits up to ReadTimeout (TimeoutException), DataReceived is raised one at a time
+' while bytes wait, and Write/WriteLine write through. Line settings (bit rate, handshake) are
+' kept but not applied.
 Imports System.IO.Ports
 Imports System.Runtime.InteropServices
 Imports System.Threading
