@@ -103,24 +103,22 @@ Partial Public Class formBase
             myPort.SavedHandshake = selectedHandshake
             myPort.ParameterChanged = False
             myPort.OpenComPort()
-        Else
-            myPort.CloseComPort(myPort.SelectedPort)
-        End If
-
-        If typeCom = typeSerial.modem Then
-            If openCom Then
+            If typeCom = typeSerial.modem Then
                 saveModemPortName = selectedPort
                 saveModemBitRate = selectedBitRate
                 saveModemdHandshake = selectedHandshake
                 savedStartupGsm = openStartUp
-            End If
-        Else
-            If openCom Then
+            Else
                 saveLocalPortName = selectedPort
                 saveLocalBitRate = selectedBitRate
                 saveLocaldHandshake = selectedHandshake
                 savedStartupLocal = openStartUp
             End If
+        Else
+            myPort.CloseComPort(myPort.SelectedPort)
+        End If
+
+        If typeCom = typeSerial.locale Then
             localComOpen = myPort.SelectedPort.IsOpen
             If localComOpen Then
                 ZordImg(pictureOn_Local)
