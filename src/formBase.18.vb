@@ -133,10 +133,10 @@ Partial Public Class formBase
     ''' <summary>
     ''' Gives every text box the designer tagged with its tab (0-4, as in SetTabName) an entry of
     ''' its own in ChkObjLimit and puts the entry's index in its Tag, as the Validating handlers
-    ''' read it. The limits are the first two numbers of the box's tooltip (min and max), or the
-    ''' one number it states (max); where the tooltip states none, the width of the field the box
-    ''' fills: 39 characters for SERVER1 and APN (40-byte slots ending in a zero), and the largest
-    ''' value the check can hold for the 4-byte counters NUMSERIE and TEMPOFILTRAON/OFF.
+    ''' read it. SERVER1 and APN take 39 characters (40-byte slots ending in a zero; the "1" in
+    ''' Server 1's tooltip is its name, not a limit). Any other box takes the first two numbers of
+    ''' its tooltip (min and max), or the one number it states (max); where it states none, the
+    ''' largest value the check can hold, for the 4-byte counters NUMSERIE and TEMPOFILTRAON/OFF.
     ''' </summary>
     Private Sub MemoLimit()
         Dim caselle As New List(Of TextBox)
@@ -149,13 +149,13 @@ Partial Public Class formBase
             Dim numeri As System.Text.RegularExpressions.MatchCollection = System.Text.RegularExpressions.Regex.Matches(ToolTip1.GetToolTip(box), "\d+")
             With ChkObjLimit(i)
                 .mtab = CInt(box.Tag)
-                If numeri.Count >= 2 Then
+                If box Is txtServer1 Or box Is txtAPN Then
+                    .max = 39
+                ElseIf numeri.Count >= 2 Then
                     .min = CUInt(numeri(0).Value)
                     .max = CUInt(numeri(1).Value)
                 ElseIf numeri.Count = 1 Then
                     .max = CUInt(numeri(0).Value)
-                ElseIf box Is txtServer1 Or box Is txtAPN Then
-                    .max = 39
                 Else
                     .max = Integer.MaxValue
                 End If

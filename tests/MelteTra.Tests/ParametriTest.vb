@@ -109,6 +109,17 @@ Public Class ParametriTest
         Using d As New Dispositivo, p As New Programma
             p.ApriPorta()
             p.LeggiParametri()
+            ' "IP o DNS" takes up to 39 characters.
+            Dim troppoLungo As New ComponentModel.CancelEventArgs, indirizzo As New ComponentModel.CancelEventArgs
+            p.Ui(Sub() p.Form.txtServer1.Text = New String("a"c, 40))
+            p.UiAsync(Sub() Programma.Evento(p.Form.txtServer1, "OnValidating", troppoLungo))
+            Programma.Messaggio("Valore fuori limite", DialogResult.OK)
+            Assert.True(troppoLungo.Cancel)
+            p.Ui(Sub()
+                     p.Form.txtServer1.Text = "10.1.2.3"
+                     Programma.Evento(p.Form.txtServer1, "OnValidating", indirizzo)
+                 End Sub)
+            Assert.False(indirizzo.Cancel)
             p.Ui(Sub()
                      p.Form.txtAngle.Text = "45"
                      p.Form.txtTimeLock.Text = "120"
@@ -125,12 +136,14 @@ Public Class ParametriTest
                      p.Form.txtAngle.Text = ""
                      p.Form.txtAPN.Text = ""
                      p.Form.txtLOGIN.Text = ""
+                     p.Form.txtServer1.Text = ""
                  End Sub)
             p.LeggiParametri()
             Assert.Equal("45", p.Ui(Function() p.Form.txtAngle.Text))
             Assert.Equal("120", p.Ui(Function() p.Form.txtTimeLock.Text))
             Assert.Equal("internet.it", p.Ui(Function() p.Form.txtAPN.Text))
             Assert.Equal("ACCESO", p.Ui(Function() p.Form.txtLOGIN.Text))
+            Assert.Equal("10.1.2.3", p.Ui(Function() p.Form.txtServer1.Text))
         End Using
     End Sub
 
