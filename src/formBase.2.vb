@@ -102,9 +102,11 @@ Partial Public Class formBase
     ''' </summary>
     Private Sub WriteItem(ByRef itm As ListViewItem)
 
-        If lswLog.InvokeRequired Then
+        ' The form is asked: lswLog is hidden from the start and, without a handle of its own,
+        ' answers InvokeRequired False on the serial thread under Mono.
+        If InvokeRequired Then
             Dim del As New WrItem(AddressOf WriteItem)
-            lswLog.Invoke(del, New Object() {itm})
+            Invoke(del, New Object() {itm})
         Else
 
             Dim nrItem As Integer = CInt(txtPartial.Text)

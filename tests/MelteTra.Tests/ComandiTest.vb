@@ -33,6 +33,8 @@ Public Class ComandiTest
                  End Sub)
             Assert.False(p.Ui(Function() p.Form.pnlTEST.Enabled))
             Programma.Attendi(Function() p.Ui(Function() p.Form.lblFeedback.Text).StartsWith("OK XD"))
+            ' The reply is also the last row of the log list, which its counter gives.
+            Assert.StartsWith("OK XD", p.Ui(Function() p.Form.lswLog.Items(CInt(p.Form.bnCntItem.Text) - 1).SubItems(3).Text))
             Programma.Attendi(Function() p.Ui(Function() p.Form.pnlTEST.Enabled))
 
             p.Ui(Sub()

@@ -51,10 +51,14 @@ Public Class FirmwareTest
         Programma.ScegliFile(file)
     End Sub
 
+    ''' <summary>
+    ''' A file covering 0000-FFF0 (33 blocks, 30 sent), uploaded three times in a row: each reply
+    ''' goes to the hidden log list, which only the window's thread may touch.
+    ''' </summary>
     <Fact>
     Public Sub IlFirmwareCaricatoVieneInviatoBloccoPerBlocco()
         Dim attesi() As Byte = Nothing
-        Dim fw As String = Cifra(FileHex(300, attesi))
+        Dim fw As String = Cifra(FileHex(4097, attesi))
         Dim immagine As String = Path.GetTempFileName()
         Using d As New Dispositivo("--firmware-out", immagine), p As New Programma
             p.ApriPorta()
@@ -64,11 +68,16 @@ Public Class FirmwareTest
             Programma.Attendi(Function() p.Ui(Function() p.Form.lbl_Warning.Text).StartsWith("FILE PER UPLOAD PRONTO"))
             Assert.Equal(attesi, Campo(Of Byte())(p.Form, "bufFirmware").Take(attesi.Length))
 
-            p.Ui(Sub() p.Form.btnStartUpLoad.PerformClick())
-            Programma.Attendi(Function() p.Ui(Function() p.Form.lbl_Warning.Text).StartsWith("UPLOAD TERMINATO"), 30000)
-            Programma.Attendi(Function() d.Uscita.Contains("end frame"))
+            For volte As Integer = 1 To 3
+                Dim volta As Integer = volte
+                Programma.Attendi(Function() p.Ui(Function() p.Form.btnStartUpLoad.Enabled))
+                p.Ui(Sub() p.Form.btnStartUpLoad.PerformClick())
+                Programma.Attendi(Function() p.Ui(Function() p.Form.lbl_Warning.Text).StartsWith("UPLOAD TERMINATO"), 60000)
+                Programma.Attendi(Function() d.Uscita.Split(ChrW(10)).Count(Function(r) r.Contains("end frame")) = volta)
+            Next
             Assert.Contains("<- BOOT ->", d.Uscita)
-            Assert.Equal(attesi, File.ReadAllBytes(immagine))
+            Assert.Equal(attesi.Take(5 * 1536), File.ReadAllBytes(immagine).Take(5 * 1536))
+            Assert.Equal(attesi.Skip(8 * 1536), File.ReadAllBytes(immagine).Skip(8 * 1536))
 
             ' A file that does not decrypt.
             File.WriteAllText(fw, "non cifrato")
