@@ -330,7 +330,8 @@ Partial Public Class formBase
             ' btnViewShape.
             If (testLMap And sender.Name = btnMap.Name) Then
                 x = CDbl(lswMyEv.Items(CInt(txtFirst.Text) - 1).SubItems(3).Text)
-                InitialZoom = CalcZoom(x, CDbl(lswMyEv.Items(CInt(txtLast.Text) - 1).SubItems(3).Text))
+                ' "a:" counts the records scanned, which can be more than the rows listed.
+                InitialZoom = CalcZoom(x, CDbl(lswMyEv.Items(Math.Min(CInt(txtLast.Text), lswMyEv.Items.Count) - 1).SubItems(3).Text))
                 InitialLatMap = lswMyEv.Items(0).SubItems(3).Text
                 InitialLngMap = lswMyEv.Items(0).SubItems(4).Text
             ElseIf (testAMap And sender.Name = btnViewShape.Name And rbOption4.Checked) Then

@@ -30,12 +30,7 @@ Public Class formMap
     Private trascina As Boolean
 
     Private Sub formMap_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Try
-            centroLat = CDbl(formBase.InitialLatMap)
-            centroLng = CDbl(formBase.InitialLngMap)
-        Catch ex As Exception
-        End Try
-        If formBase.InitialZoom > 0 Then zoom = formBase.InitialZoom
+        Centra()
         AddHandler formBase.SndTrace, AddressOf ReceiveArrayFromBase
         AddHandler formBase.SndPoint, AddressOf SegnaPunto
         AddHandler formBase.PktNewRectangle, AddressOf NuovoRettangolo
@@ -53,8 +48,22 @@ Public Class formMap
 
 #Region "From formBase"
 
+    ''' <summary>
+    ''' Takes the centre and zoom formBase set for the MAP press: on opening, and for each trace or
+    ''' shape it sends, as the map may already be open.
+    ''' </summary>
+    Private Sub Centra()
+        Try
+            centroLat = CDbl(formBase.InitialLatMap)
+            centroLng = CDbl(formBase.InitialLngMap)
+        Catch ex As Exception
+        End Try
+        If formBase.InitialZoom > 0 Then zoom = formBase.InitialZoom
+    End Sub
+
     ''' <summary>The trace: its points are drawn and joined in their order.</summary>
     Public Sub ReceiveArrayFromBase(ByVal punti() As clsArray.latlng)
+        Centra()
         traccia = If(punti, New clsArray.latlng() {})
         segnato = -1
         conSegno = False
@@ -72,14 +81,17 @@ Public Class formMap
     End Sub
 
     Private Sub NuovoRettangolo(ByVal x1 As Double, ByVal y1 As Double, ByVal x2 As Double, ByVal y2 As Double)
+        Centra()
         MostraArea("rectangle", {New clsArray.latlng With {.mlat = x1, .mlng = y1}, New clsArray.latlng With {.mlat = x2, .mlng = y2}}, 0)
     End Sub
 
     Private Sub NuovoCerchio(ByVal radius As Integer, ByVal x As Double, ByVal y As Double)
+        Centra()
         MostraArea("circle", {New clsArray.latlng With {.mlat = x, .mlng = y}}, radius)
     End Sub
 
     Private Sub NuovoPoligono(ByVal polAr() As clsArray.latlng)
+        Centra()
         MostraArea("polygon", polAr, 0)
     End Sub
 

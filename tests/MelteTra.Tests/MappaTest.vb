@@ -28,16 +28,15 @@ Public Class MappaTest
             p.LeggiParametri()
             p.Ui(Sub()
                      p.Form.TabControl1.SelectedTab = p.Form.TabPage5
-                     p.Form.txtNumEvents.Text = "4"
+                     p.Form.txtNumEvents.Text = "40"
                      p.Form.btnReadEvents.PerformClick()
                  End Sub)
             Programma.Attendi(Function() p.Ui(Function() p.Form.lbl_Warning.Text) = "Lettura eventi terminata!")
-            p.Ui(Sub()
-                     p.Form.txtFirst.Text = "1"
-                     p.Form.txtLast.Text = "4"
-                     p.Form.btnMap.PerformClick()
-                 End Sub)
+            ' "a:" reads 40 for the 4 rows listed; the first press is centred on the first event.
+            Assert.Equal("40", p.Ui(Function() p.Form.txtLast.Text))
+            p.Ui(Sub() p.Form.btnMap.PerformClick())
             Dim m As MelteTra.formMap = Programma.Attendi(Function() Programma.Aperta(Of MelteTra.formMap)())
+            Assert.Equal({45.4, 9.1}, p.Ui(Function() {Math.Round(m.centroLat, 4), Math.Round(m.centroLng, 4)}))
             ' The "Gps = NO" row is left out.
             Assert.Equal({45.4, 45.45, 45.5}, p.Ui(Function() m.traccia.Select(Function(x) Math.Round(x.mlat, 4)).ToArray()))
             Assert.Equal({9.1, 9.15, 9.2}, p.Ui(Function() m.traccia.Select(Function(x) Math.Round(x.mlng, 4)).ToArray()))
@@ -88,6 +87,8 @@ Public Class MappaTest
                  End Sub)
             Assert.Equal("rectangle", p.Ui(Function() m.area))
             Assert.Equal({45.6, 9.1, 45.4, 9.3}, p.Ui(Function() {m.areaPunti(0).mlat, m.areaPunti(0).mlng, m.areaPunti(1).mlat, m.areaPunti(1).mlng}))
+            ' The map already open takes the centre and zoom of this press: corner X2, Y1.
+            Assert.Equal({45.6, 9.1, p.Ui(Function() p.Form.InitialZoom)}, p.Ui(Function() {m.centroLat, m.centroLng, m.zoom}))
 
             p.Ui(Sub()
                      p.Form.rbOption4.Checked = True
@@ -100,6 +101,7 @@ Public Class MappaTest
                  End Sub)
             Assert.Equal("polygon", p.Ui(Function() m.area))
             Assert.Equal({9.1, 9.1, 9.3, 9.3}, p.Ui(Function() m.areaPunti.Select(Function(x) x.mlng).ToArray()))
+            Assert.Equal({45.4, 9.1}, p.Ui(Function() {m.centroLat, m.centroLng}))
         End Using
     End Sub
 
