@@ -256,7 +256,7 @@ Partial Public Class formBase
 	End Function
 
 
-	Private Sub DataFromMonitor(ByRef msg As String)
+	Private Sub DataFromMonitor(ByRef msg As String) Handles evMonitor.SendToBase
 
 		SerialPortLocal.WriteLine(msg)
 

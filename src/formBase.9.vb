@@ -688,7 +688,6 @@ Partial Public Class formBase
         AddHandler SerialPortLocal.UserInterfaceData, AddressOf CommInfo
         AddHandler SerialPortGsm.UserInterfaceData, AddressOf DataFromGsm
 
-        AddHandler evMonitor.SendToBase, AddressOf DataFromMonitor
         AddHandler evReadFlash2, AddressOf ReadParamFlash2
         AddHandler evWriteFlash2, AddressOf WriteParamFlash2
         AddHandler evReadEvents, AddressOf ReadEvents

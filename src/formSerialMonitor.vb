@@ -273,6 +273,11 @@ Public Class formSerialMonitor
 
     End Sub
 
+    Private Sub formSerialMonitor_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles Me.FormClosed
+        ' A closed monitor takes no more traffic; formBase hands it to the next one it opens.
+        RemoveHandler formBase.WriteRequest, AddressOf DataFromFormBase
+    End Sub
+
     Private Sub btnSetEncode_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSetEncode.Click
 
         If txtValEncoding.Text <> "" Then

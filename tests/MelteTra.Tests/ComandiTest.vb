@@ -79,6 +79,32 @@ Public Class ComandiTest
                      m.btnSend.PerformClick()
                  End Sub)
             Programma.Attendi(Function() p.Ui(Function() m.rtbMonitor.Text).Contains("4F-4B-20-53-4C"))
+
+            ' Closed, "Send" to the modem still goes out; opened again, the monitor sends a line
+            ' and shows the traffic, each line once.
+            p.Ui(Sub()
+                     m.Close()
+                     p.Form.TabControl1.SelectedTab = p.Form.TabPage10
+                     p.Form.TabControl2.SelectedTab = p.Form.TabPage8
+                     p.Form.txtToModem.Text = "AT"
+                     p.Form.chkCrLf.Checked = True
+                     p.Form.btnSndToModem.PerformClick()
+                 End Sub)
+            Programma.Attendi(Function() p.Ui(Function() p.Form.lblFeedback.Text).StartsWith("OK AT"))
+            p.Ui(Sub() p.Form.tsmnu_openMonitor.PerformClick())
+            Dim riaperto As MelteTra.formSerialMonitor = Programma.Attendi(Function() Programma.Aperta(Of MelteTra.formSerialMonitor)())
+            p.Ui(Sub()
+                     riaperto.txtMsgSnd.Text = "XP"
+                     riaperto.chkCrLf.Checked = True
+                     riaperto.btnSend.PerformClick()
+                 End Sub)
+            Programma.Attendi(Function() p.Ui(Function() riaperto.rtbMonitor.Text).Contains("OK XP"))
+            p.Ui(Sub() p.Form.btnSndToModem.PerformClick())
+            Programma.Attendi(Function() p.Ui(Function() riaperto.rtbMonitor.Text).Contains("OK AT"))
+            Dim testo As String = p.Ui(Function() riaperto.rtbMonitor.Text)
+            Assert.Equal(testo.IndexOf("OK XP"), testo.LastIndexOf("OK XP"))
+            Assert.Equal(testo.IndexOf("OK AT"), testo.LastIndexOf("OK AT"))
+            Assert.Single(d.Uscita.Split(ChrW(10)).Where(Function(r) r.StartsWith("<- XP ->")))
         End Using
     End Sub
 
