@@ -749,8 +749,9 @@ Partial Public Class formBase
         End If
 
         InitTabPage(myObj:=defaultPar)
-        ' Under Mono the page shown follows the index only when the index changes.
-        TabControl1.SelectedIndex = 1
+        ' Under Mono the page shown follows the index only when the index changes, and the page
+        ' shown before the pages moved (Controlli) is hidden only when its own index is left.
+        TabControl1.SelectedTab = TabPage3
         TabControl1.SelectedIndex = 0
         KeyPreview = True
 
