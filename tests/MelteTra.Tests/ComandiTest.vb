@@ -60,14 +60,19 @@ Public Class ComandiTest
             p.ApriPorta()
             p.LeggiParametri()
             p.Sblocca()
-            p.Ui(Sub() p.Form.tsmnu_openMonitor.PerformClick())
-            Dim m As MelteTra.formSerialMonitor = Programma.Attendi(Function() Programma.Aperta(Of MelteTra.formSerialMonitor)())
-            p.Ui(Sub()
-                     m.txtMsgSnd.Text = "XL"
-                     m.chkCrLf.Checked = True
-                     m.btnSend.PerformClick()
-                 End Sub)
-            Programma.Attendi(Function() p.Ui(Function() m.rtbMonitor.Text).Contains("OK XL"))
+            ' Opens the monitor from the menu and sends a line, which the device answers "OK line".
+            Dim apriEInvia = Function(riga As String) As MelteTra.formSerialMonitor
+                                 p.Ui(Sub() p.Form.tsmnu_openMonitor.PerformClick())
+                                 Dim aperto As MelteTra.formSerialMonitor = Programma.Attendi(Function() Programma.Aperta(Of MelteTra.formSerialMonitor)())
+                                 p.Ui(Sub()
+                                          aperto.txtMsgSnd.Text = riga
+                                          aperto.chkCrLf.Checked = True
+                                          aperto.btnSend.PerformClick()
+                                      End Sub)
+                                 Programma.Attendi(Function() p.Ui(Function() aperto.rtbMonitor.Text).Contains("OK " & riga))
+                                 Return aperto
+                             End Function
+            Dim m As MelteTra.formSerialMonitor = apriEInvia("XL")
             Assert.Contains("Tx: ", p.Ui(Function() m.rtbMonitor.Text))
             Assert.Contains("Rx: ", p.Ui(Function() m.rtbMonitor.Text))
             Assert.Contains("<- XL ->", d.Uscita)
@@ -91,14 +96,7 @@ Public Class ComandiTest
                      p.Form.btnSndToModem.PerformClick()
                  End Sub)
             Programma.Attendi(Function() p.Ui(Function() p.Form.lblFeedback.Text).StartsWith("OK AT"))
-            p.Ui(Sub() p.Form.tsmnu_openMonitor.PerformClick())
-            Dim riaperto As MelteTra.formSerialMonitor = Programma.Attendi(Function() Programma.Aperta(Of MelteTra.formSerialMonitor)())
-            p.Ui(Sub()
-                     riaperto.txtMsgSnd.Text = "XP"
-                     riaperto.chkCrLf.Checked = True
-                     riaperto.btnSend.PerformClick()
-                 End Sub)
-            Programma.Attendi(Function() p.Ui(Function() riaperto.rtbMonitor.Text).Contains("OK XP"))
+            Dim riaperto As MelteTra.formSerialMonitor = apriEInvia("XP")
             p.Ui(Sub() p.Form.btnSndToModem.PerformClick())
             Programma.Attendi(Function() p.Ui(Function() riaperto.rtbMonitor.Text).Contains("OK AT"))
             Dim testo As String = p.Ui(Function() riaperto.rtbMonitor.Text)
