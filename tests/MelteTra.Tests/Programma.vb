@@ -172,6 +172,11 @@ Public NotInheritable Class Programma
             Form.BeginInvoke(New Action(Sub() Form.Close()))
         Catch ex As Exception
         End Try
-        filoUi.Join(20000)
+        ' Under Mono the loop of a program started after others in this process can miss its quit
+        ' message once the main form is gone; left running, it stalls the next program's window.
+        If Not filoUi.Join(5000) Then
+            filoUi.Abort()
+            filoUi.Join(5000)
+        End If
     End Sub
 End Class
