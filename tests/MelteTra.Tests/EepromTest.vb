@@ -62,10 +62,11 @@ Public Class EepromTest
                      p.Form.txtEndCar.Text = ""
                      p.Form.btnReadEeprom.PerformClick()
                  End Sub)
-            Programma.Attendi(Function() p.Ui(Function() p.Form.txtp1.Text) = "12")
+            ' txtEndCar is the last box the read fills.
+            Programma.Attendi(Function() p.Ui(Function() p.Form.txtEndCar.Text) = "1800")
+            Assert.Equal("12", p.Ui(Function() p.Form.txtp1.Text))
             Assert.Equal("3700", p.Ui(Function() p.Form.txtp5.Text))
             Assert.Equal("7", p.Ui(Function() p.Form.txtP11.Text))
-            Assert.Equal("1800", p.Ui(Function() p.Form.txtEndCar.Text))
 
             p.Ui(Sub() p.Form.txtp1.Text = "1")
             p.UiAsync(Sub() p.Form.btnOriginal.PerformClick())
