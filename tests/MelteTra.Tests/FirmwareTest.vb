@@ -76,8 +76,9 @@ Public Class FirmwareTest
                 Programma.Attendi(Function() d.Uscita.Split(ChrW(10)).Count(Function(r) r.Contains("end frame")) = volta)
             Next
             Assert.Contains("<- BOOT ->", d.Uscita)
-            Assert.Equal(attesi.Take(5 * 1536), File.ReadAllBytes(immagine).Take(5 * 1536))
-            Assert.Equal(attesi.Skip(8 * 1536), File.ReadAllBytes(immagine).Skip(8 * 1536))
+            Dim ricevuto As Byte() = File.ReadAllBytes(immagine)
+            Assert.Equal(attesi.Take(5 * 1536), ricevuto.Take(5 * 1536))
+            Assert.Equal(attesi.Skip(8 * 1536), ricevuto.Skip(8 * 1536))
 
             ' A file that does not decrypt.
             File.WriteAllText(fw, "non cifrato")
