@@ -189,6 +189,7 @@ Public Class ReadWriteData
         Buf(2) = CByte(nc Mod 256)
         Buf(3) = CByte(nc \ 256)
 
+        Return True
     End Function
 
     ''' <summary>
@@ -2160,6 +2161,7 @@ Public Class ReadWriteData
                     Buf(ix + j) = bTmp(j)
                 Next
                 Buf(ix + j) = &H0
+                ix += 30
             Else
 
                 ' Below firmware 5, four zero bytes are written explicitly and 30 more are
@@ -2284,7 +2286,7 @@ Public Class ReadWriteData
             ix = 18
         End If
 
-
+        Return True
     End Function
     ''' <summary>
     ''' Plain sum of the first lngb bytes, with no carry folding or complement. Example: E9 9E gives
