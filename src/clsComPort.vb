@@ -401,11 +401,13 @@ Public Class clsComPort
                 If Not IsNothing(SelectedPort) Then
                 End If
 
-                ' If the port is already open and PortChanged is set, Open throws
-                ' InvalidOperationException. That lands in the handler below and leaves
-                ' PortChanged set.
+                ' If the port is already open and PortChanged is set, it is closed first so
+                ' that Open can run again.
                 If Not (SelectedPort.IsOpen) Or PortChanged Then
 
+                    If (SelectedPort.IsOpen) Then
+                        SelectedPort.Close()
+                    End If
                     ' With ASCII encoding, WriteLine sends characters above 127 as '?'.
                     SelectedPort.Encoding = System.Text.Encoding.ASCII
                     SelectedPort.Open()
@@ -415,6 +417,8 @@ Public Class clsComPort
                         SelectedPort.ReadTimeout = 110
                         SelectedPort.WriteTimeout = 200
                         ' for the incoming data
+                        RemoveHandler SelectedPort.DataReceived, SerialDataReceivedEventHandler1
+                        RemoveHandler SelectedPort.ErrorReceived, SerialErrorReceivedEventHandler1
                         AddHandler SelectedPort.DataReceived, SerialDataReceivedEventHandler1
                         AddHandler SelectedPort.ErrorReceived, SerialErrorReceivedEventHandler1
 
