@@ -601,10 +601,9 @@ Partial Public Class formBase
 
                 .Stocked = CUShort(txtp10.Text)
 
-                ' A box that is empty, non-numeric or outside 0..65535 makes CUShort throw, which
-                ' clears ok and stops the write. A negative SyncSec is refused here even though it
-                ' is read as signed.
-                .SyncSec = CUShort(txtP11.Text)
+                ' A box that is empty, non-numeric or outside its range makes the conversion throw,
+                ' which clears ok and stops the write. SyncSec is signed, as it is read.
+                .SyncSec = CShort(txtP11.Text)
 
                 .TIMECAR = CUShort(txtEndCar.Text)
 
@@ -766,7 +765,7 @@ Partial Public Class formBase
         myEVENTS.EndIndx = CInt(txtNumEvents.Text)
         ' Maximum is half the event count rounded to an integer, so 1016 gives 508.
         ProgressBar2.Maximum = myEVENTS.EndIndx / 2
-        ProgressBar2.Value = 1
+        ProgressBar2.Value = Math.Min(1, ProgressBar2.Maximum)
         View(ProgressBar2, True)
 
         ReadEvents()
