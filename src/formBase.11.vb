@@ -117,8 +117,8 @@ Partial Public Class formBase
         Try
 
             Dim nrec As Integer = lswMyEv.Items.Count
-            ' CUInt throws on non-numeric or negative text, and the Catch then returns without
-            ' sending a trace.
+            ' CUInt throws on non-numeric or negative text, and the Catch then warns and returns
+            ' without sending a trace.
             Dim last As Integer = CUInt(txtLast.Text)
             If last > nrec Then
                 txtLast.Text = nrec.ToString
@@ -153,6 +153,7 @@ Partial Public Class formBase
             Next
 
         Catch ex As Exception
+            WrWarn("Errore nei dati della traccia: " & ex.Message)
             Return
 
         End Try
@@ -391,6 +392,8 @@ Partial Public Class formBase
         SendTraceToGoogle()
 
         Dim nPoint As Integer
+        RemoveHandler evMap.evDataShape, AddressOf Me.WriteGeofence
+        RemoveHandler evMap.evPassPoint, AddressOf Me.SelectLswRow
         AddHandler evMap.evDataShape, AddressOf Me.WriteGeofence
         AddHandler evMap.evPassPoint, AddressOf Me.SelectLswRow
 
@@ -481,7 +484,7 @@ Partial Public Class formBase
             End If
 
         Catch ex As Exception
-
+            WrWarn("Errore nei dati della forma: " & ex.Message)
         End Try
 
     End Sub
