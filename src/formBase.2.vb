@@ -502,6 +502,9 @@ Partial Public Class formBase
                             If myEVENTS.StartIndx = 1000 Or myEVENTS.StartIndx >= myEVENTS.EndIndx Then
                                 WrWarn("Lettura eventi terminata!")
                                 View(ProgressBar2, False)
+                                readDone = True
+                                EnableUpload()
+                                caseStatusIO = 0
                             Else
                                 ' Example: StartIndx 980 becomes 1020, is capped to 1000 and
                                 ' switches to the 16-block request. The next reply then meets the
@@ -594,8 +597,8 @@ Partial Public Class formBase
                             For i = 0 To buf.Length - 1
                                 tmpBuf(i) = buf(i)
                             Next
+                            RaiseEvent evReadFlash2()
                         End If
-                        RaiseEvent evReadFlash2()
                     Else
                         If buf.Length >= 1000 Then
                             Dim TempArr2(2128) As Byte ' sono +1 per le scritture su txtbox da programma
@@ -676,6 +679,7 @@ Partial Public Class formBase
                                             If buf(8) = &H52 Then
                                                 If buf(9) = &H53 Then
                                                     WrWarn("POCKET RESET!")
+                                                    vRes = True
                                                 End If
                                             End If
                                         End If
