@@ -267,7 +267,7 @@ Partial Public Class formBase
                 Array.Copy(buf, ixsource, appBuf, 0, 6)
 
                 ' PASSWORD is a 6-byte field, and only its last byte, offset 5, is cleared in buf.
-                .PASSWORD = System.Text.Encoding.UTF8.GetString(appBuf)
+                .PASSWORD = System.Text.Encoding.UTF8.GetString(appBuf, 0, 6)
                 buf(ixsource + 5) = CByte(0)
                 ixsource += 6
 
@@ -277,7 +277,7 @@ Partial Public Class formBase
                 ixsource += 40
 
                 Array.Copy(buf, ixsource, appBuf, 0, 6)
-                .PIN = System.Text.Encoding.UTF8.GetString(appBuf)
+                .PIN = System.Text.Encoding.UTF8.GetString(appBuf, 0, 6)
                 buf(ixsource + 5) = CByte(0)
                 ixsource += 6
 
@@ -560,22 +560,22 @@ Partial Public Class formBase
                     ixsource += 40
                 End If
                 Array.Copy(buf, ixsource, appBuf, 0, 20)
-                .TELUS1 = System.Text.Encoding.UTF8.GetString(appBuf)
+                .TELUS1 = System.Text.Encoding.UTF8.GetString(appBuf, 0, 20)
                 buf(ixsource + 19) = CByte(0)
                 ixsource += 20
 
                 Array.Copy(buf, ixsource, appBuf, 0, 20)
-                .TELUS2 = System.Text.Encoding.UTF8.GetString(appBuf)
+                .TELUS2 = System.Text.Encoding.UTF8.GetString(appBuf, 0, 20)
                 buf(ixsource + 19) = CByte(0)
                 ixsource += 20
 
                 Array.Copy(buf, ixsource, appBuf, 0, 20)
-                .TELUS3 = System.Text.Encoding.UTF8.GetString(appBuf)
+                .TELUS3 = System.Text.Encoding.UTF8.GetString(appBuf, 0, 20)
                 buf(ixsource + 19) = CByte(0)
                 ixsource += 20
 
                 Array.Copy(buf, ixsource, appBuf, 0, 20)
-                .TELUS4 = System.Text.Encoding.UTF8.GetString(appBuf)
+                .TELUS4 = System.Text.Encoding.UTF8.GetString(appBuf, 0, 20)
                 buf(ixsource + 19) = CByte(0)
                 ixsource += 20
 
