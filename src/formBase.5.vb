@@ -341,10 +341,10 @@ Partial Public Class formBase
                     txtInManGround.Text = (.TEMPOENABLEMANGROUND * .TICK).ToString()
 
                     'Combo berry
-                    If (cbInp1.Items.Count - 1 >= .TXSTATI(0) And myGlobal.StatiDelta.mkTxStati) Then
-                        ' Only input 1 is compared with the list size. Each TXSTATI byte holds two
-                        ' fields, picked by the mkTxStati and mkStatoOn masks. The masked value is
-                        ' used unshifted as the index, so an out-of-range index on any of these
+                    If (cbInp1.Items.Count - 1 >= (.TXSTATI(0) And myGlobal.StatiDelta.mkTxStati)) Then
+                        ' Only input 1 is compared with the list size. Each TXSTATI word holds two
+                        ' fields: the mkTxStati byte indexes the input list and the mkStatoOn byte,
+                        ' shifted down, the state list. An out-of-range index on any of these
                         ' sixteen combos throws and ends the fill.
                         cbInp1.SelectedIndex = .TXSTATI(0) And myGlobal.StatiDelta.mkTxStati
                         cbInp2.SelectedIndex = .TXSTATI(1) And myGlobal.StatiDelta.mkTxStati
@@ -355,14 +355,14 @@ Partial Public Class formBase
                         cbInp7.SelectedIndex = .TXSTATI(6) And myGlobal.StatiDelta.mkTxStati
                         cbInp8.SelectedIndex = .TXSTATI(7) And myGlobal.StatiDelta.mkTxStati
 
-                        cbStOn1.SelectedIndex = .TXSTATI(0) And myGlobal.StatiDelta.mkStatoOn
-                        cbStOn2.SelectedIndex = .TXSTATI(1) And myGlobal.StatiDelta.mkStatoOn
-                        cbStOn3.SelectedIndex = .TXSTATI(2) And myGlobal.StatiDelta.mkStatoOn
-                        cbStOn4.SelectedIndex = .TXSTATI(3) And myGlobal.StatiDelta.mkStatoOn
-                        cbStOn5.SelectedIndex = .TXSTATI(4) And myGlobal.StatiDelta.mkStatoOn
-                        cbStOn6.SelectedIndex = .TXSTATI(5) And myGlobal.StatiDelta.mkStatoOn
-                        cbStOn7.SelectedIndex = .TXSTATI(6) And myGlobal.StatiDelta.mkStatoOn
-                        cbStOn8.SelectedIndex = .TXSTATI(7) And myGlobal.StatiDelta.mkStatoOn
+                        cbStOn1.SelectedIndex = (.TXSTATI(0) And myGlobal.StatiDelta.mkStatoOn) >> 8
+                        cbStOn2.SelectedIndex = (.TXSTATI(1) And myGlobal.StatiDelta.mkStatoOn) >> 8
+                        cbStOn3.SelectedIndex = (.TXSTATI(2) And myGlobal.StatiDelta.mkStatoOn) >> 8
+                        cbStOn4.SelectedIndex = (.TXSTATI(3) And myGlobal.StatiDelta.mkStatoOn) >> 8
+                        cbStOn5.SelectedIndex = (.TXSTATI(4) And myGlobal.StatiDelta.mkStatoOn) >> 8
+                        cbStOn6.SelectedIndex = (.TXSTATI(5) And myGlobal.StatiDelta.mkStatoOn) >> 8
+                        cbStOn7.SelectedIndex = (.TXSTATI(6) And myGlobal.StatiDelta.mkStatoOn) >> 8
+                        cbStOn8.SelectedIndex = (.TXSTATI(7) And myGlobal.StatiDelta.mkStatoOn) >> 8
 
                     End If
 
