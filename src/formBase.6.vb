@@ -132,8 +132,13 @@ Partial Public Class formBase
 
       Private Sub DisableUpload()
 
-            btnWrite.Enabled = False
-            btnWrite.FlatAppearance.BorderColor = Color.Gainsboro    'disabilitazione visuale al lavoro
+            If btnWrite.InvokeRequired = True Then
+                  Dim d As New Enab(AddressOf DisableUpload)
+                  Me.btnWrite.Invoke(d)
+            Else
+                  btnWrite.Enabled = False
+                  btnWrite.FlatAppearance.BorderColor = Color.Gainsboro    'disabilitazione visuale al lavoro
+            End If
 
       End Sub
 
@@ -326,11 +331,15 @@ Partial Public Class formBase
                   Exit Sub
             End If
 
-            ' Retries always resend bank 1, whatever bank the first write used.
+            ' Retries resend the same bank as the pending write (state 7 means bank 2).
             If WriteOK = False Then
                   If WrRetry > 0 Then
                         WrRetry -= 1
-                        WriteParameters(1)
+                        If caseStatusIO = 7 Then
+                              WriteParameters(2)
+                        Else
+                              WriteParameters(1)
+                        End If
                   Else
                         EnableUpload()
                   End If
