@@ -314,7 +314,7 @@ Partial Public Class formBase
 
                 ' From firmware 5 release 3 on, FLICK is fixed at 40 or 0 by the checkbox. Older
                 ' firmware takes the text box value.
-                If (.VERSIONEFIRMWARE >= 5 And .RELEASEFIRMWARE > 2) Then
+                If (.VERSIONEFIRMWARE > 5 Or (.VERSIONEFIRMWARE = 5 And .RELEASEFIRMWARE > 2)) Then
                     If (chkFlickFlick.Checked = True) Then .FLICK = 40 Else .FLICK = 0
                 Else
                     .FLICK = txtFliccker.Text
