@@ -363,9 +363,9 @@ Partial Public Class formBase
 
 		If rbLog.Checked Then
 			' Val returns 0 for non-numeric text, so nothing scrolls.
-			If lswLog.Items.Count > 0 AndAlso Val(bnpItem.Text) > 0 Then lswLog.EnsureVisible(CInt(Val(bnpItem.Text)))
+			If lswLog.Items.Count > 0 AndAlso Val(bnpItem.Text) > 0 Then lswLog.EnsureVisible(Min(lswLog.Items.Count, CInt(Val(bnpItem.Text))) - 1)
 		Else
-			If lswMyEv.Items.Count > 0 AndAlso Val(bnpItem.Text) > 0 Then lswMyEv.EnsureVisible(CInt(Val(bnpItem.Text)))
+			If lswMyEv.Items.Count > 0 AndAlso Val(bnpItem.Text) > 0 Then lswMyEv.EnsureVisible(Min(lswMyEv.Items.Count, CInt(Val(bnpItem.Text))) - 1)
 
 
 		End If
@@ -462,6 +462,7 @@ Partial Public Class formBase
 			MsgBox("La banda radio del pocket è diversa dalla banda" & ControlChars.CrLf & _
 					 "memorizzata negli attributi dell'area appena selezionata." & ControlChars.CrLf & _
 					 "Per proseguire occorre cambiare le impostazioni!", MsgBoxStyle.OkOnly, "Attenzione")
+			StopRecursive = False
 			Exit Sub
 		End If
 		If error_share_partition = True Then
