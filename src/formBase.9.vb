@@ -246,7 +246,7 @@ Partial Public Class formBase
                 If BloccoFlash > 1 Then
                     If retry > 0 Then
                         retry = retry - 1
-                        BloccoFlash -= 1
+                        BloccoFlash = BloccoInviato
                         SendBlock()
                     Else
                         RqSendBlk = False
@@ -343,7 +343,7 @@ Partial Public Class formBase
             TimerWrFlash.Interval = 4000
             ' Skip loop. errorTransfer becomes True as soon as the current block holds a byte
             ' other than FF, and that block is then sent below. A block that is all FF is not sent
-            ' at all; the number just advances. If the number passes the last block, only the end
+            ' at all; the number moves on in the send order. If the number passes the last block, only the end
             ' frame goes out. The progress bar moves for every skipped block too.
             While (Not errorTransfer)
                 For i = 0 To 1535
@@ -359,7 +359,14 @@ Partial Public Class formBase
                     bufSend(6 + i) = Not bufSend(6 + i)
                 Next i
                 If Not errorTransfer Then
-                    BloccoFlash += 1 'se era un file uguale a FF salto la scrittura nella flash
+                    If BloccoFlash = 8 Then
+                        BloccoFlash = lastBlock
+                    Else
+                        BloccoFlash += 1 'se era un file uguale a FF salto la scrittura nella flash
+                        If BloccoFlash = lastBlock Then
+                            BloccoFlash = 8
+                        End If
+                    End If
                 End If
                 If BloccoFlash = lastBlock - 1 Then
                     RefrProgBar(ProgressBar1, lastBlock)
@@ -404,6 +411,7 @@ Partial Public Class formBase
             bufSend(3) = &H6
             bufSend(4) = &H46
             bufSend(5) = BloccoFlash
+            BloccoInviato = BloccoFlash
 
             bufChk = BitConverter.GetBytes(ReadWriteData.ComputeChecksum(bufSend, 1542))
 

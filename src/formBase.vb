@@ -185,6 +185,7 @@ Partial Public Class formBase
     Dim ixSelect As Integer
     Dim serialNum As Integer
     Dim BloccoFlash
+    Dim BloccoInviato As Integer
     Dim lastBlock As Integer
     Dim bufFirmware() As Byte
     Const nBFLASH As Integer = 128
