@@ -153,17 +153,16 @@ Public Class formHandleDB
     ' from txtIdRecord.
     idParam = DataGridView1.Rows(irow).Cells(0).Value
     txtIdRecord.Text = idParam.ToString
-    ' A DBNull cell throws when converted to String. The empty Catch then leaves the boxes after
-    ' it showing the previous row's text.
+    ' A DBNull cell is shown as an empty box, so no box keeps the previous row's text.
     Try
       If tabSelect = "TabArea" Then
-        txtIdSelect.Text = DataGridView1.Rows(irow).Cells(1).Value
-        txtCodSelect.Text = DataGridView1.Rows(irow).Cells(2).Value
-        txtNote.Text = DataGridView1.Rows(irow).Cells(12).Value
+        txtIdSelect.Text = Convert.ToString(DataGridView1.Rows(irow).Cells(1).Value)
+        txtCodSelect.Text = Convert.ToString(DataGridView1.Rows(irow).Cells(2).Value)
+        txtNote.Text = Convert.ToString(DataGridView1.Rows(irow).Cells(12).Value)
       ElseIf tabSelect = "TabPar" Then
-        txtIdSelect.Text = DataGridView1.Rows(irow).Cells(1).Value
-        txtCodSelect.Text = DataGridView1.Rows(irow).Cells(2).Value
-        txtNote.Text = DataGridView1.Rows(irow).Cells(6).Value
+        txtIdSelect.Text = Convert.ToString(DataGridView1.Rows(irow).Cells(1).Value)
+        txtCodSelect.Text = Convert.ToString(DataGridView1.Rows(irow).Cells(2).Value)
+        txtNote.Text = Convert.ToString(DataGridView1.Rows(irow).Cells(6).Value)
       End If
     Catch ex As Exception
 
@@ -258,9 +257,10 @@ Public Class formHandleDB
       ' Ident text from column 1.
       Dim bFlag As Boolean = clsDB.GetSingleRecordArea(connString, CULng(txtIdRecord.Text), tabSelect, nomeArea, cArea, pass, banda, indice, freq, passo, velTx, _
                                               impiegt, impsos, attpro, ndip)
-      ' This event is raised whatever bFlag holds, so handlers can receive the default values set
-      ' above.
-      RaiseEvent evAreaAvailable(nomeArea, cArea, pass, banda, indice, freq, passo, velTx, impiegt, impsos, attpro, ndip)
+      ' This event is raised only when the record was read.
+      If bFlag Then
+        RaiseEvent evAreaAvailable(nomeArea, cArea, pass, banda, indice, freq, passo, velTx, impiegt, impsos, attpro, ndip)
+      End If
       Me.Close()
     ElseIf tabSelect = "TabPar" Then
       Dim mystring As String = ""
