@@ -47,9 +47,11 @@ Public Class formSerialMonitor
                     Dim IncDec As String = "Tx: "
                     If mRecv Then
                         IncDec = "Rx: "
+                        rtbMonitor.SelectionColor = colorTimeReceive
                     End If
                     rtbMonitor.AppendText(vbCrLf & IncDec & ora & " ")
                 End If
+                If mRecv Then rtbMonitor.SelectionColor = colorReceive
 
                 If Not chkLock.Checked Then
 
@@ -128,6 +130,7 @@ Public Class formSerialMonitor
         temp.Rtf = rtbMonitor.SelectedRtf
         rtbMonitor.Clear()
         rtbMonitor.Rtf = temp.Rtf
+        temp.Dispose()
         temp = Nothing
         ' The caret goes back to the end so that later appends and ScrollToCaret land at the
         ' bottom.
@@ -283,9 +286,9 @@ Public Class formSerialMonitor
         If txtValEncoding.Text <> "" Then
             ' Val reads only the leading number, so "850abc" gives 850 and non-numeric text gives
             ' 0. GetEncoding(0) returns the system default encoding.
-            Dim mValEncoding As Integer = CInt(Val(txtValEncoding.Text))
             ' If the code page is unavailable, en keeps its previous encoding.
             Try
+                Dim mValEncoding As Integer = CInt(Val(txtValEncoding.Text))
                 en = Encoding.GetEncoding(mValEncoding)
             Catch
                 MsgBox("CODIFICA NON DISPONIBILE!", MsgBoxStyle.Exclamation, "Attenzione")
