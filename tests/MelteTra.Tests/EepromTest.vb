@@ -50,7 +50,8 @@ Public Class EepromTest
             p.Ui(Sub()
                      p.Form.txtp1.Text = "12"
                      p.Form.txtp5.Text = "3700"
-                     p.Form.txtP11.Text = "7"
+                     ' SyncSec is signed.
+                     p.Form.txtP11.Text = "-7"
                      p.Form.txtEndCar.Text = "1800"
                      p.Form.btnWriteEeprom.PerformClick()
                  End Sub)
@@ -66,7 +67,7 @@ Public Class EepromTest
             Programma.Attendi(Function() p.Ui(Function() p.Form.txtEndCar.Text) = "1800")
             Assert.Equal("12", p.Ui(Function() p.Form.txtp1.Text))
             Assert.Equal("3700", p.Ui(Function() p.Form.txtp5.Text))
-            Assert.Equal("7", p.Ui(Function() p.Form.txtP11.Text))
+            Assert.Equal("-7", p.Ui(Function() p.Form.txtP11.Text))
 
             p.Ui(Sub() p.Form.txtp1.Text = "1")
             p.UiAsync(Sub() p.Form.btnOriginal.PerformClick())

@@ -49,6 +49,24 @@ Public Class EventiTest
                  End Sub)
             Assert.Equal("2", p.Ui(Function() p.Form.bnpItem.Text))
             Assert.Equal("SOS", p.Ui(Function() p.Form.tstTxt.Text))
+
+            ' The read is over: a test command's reply goes to the log again, not to the events.
+            p.Sblocca()
+            p.Ui(Sub()
+                     p.Form.TabControl2.SelectedTab = p.Form.TabPage6
+                     p.Form.btnFeedbON.PerformClick()
+                 End Sub)
+            Programma.Attendi(Function() p.Ui(Function() p.Form.lblFeedback.Text).StartsWith("OK XD"))
+
+            ' One event asked for: the bar has no room for a step, and the read still runs.
+            p.Ui(Sub()
+                     p.Form.TabControl1.SelectedTab = p.Form.TabPage5
+                     p.Form.lbl_Warning.Text = ""
+                     p.Form.txtNumEvents.Text = "1"
+                     p.Form.btnReadEvents.PerformClick()
+                 End Sub)
+            Programma.Attendi(Function() p.Ui(Function() p.Form.lbl_Warning.Text) = "Lettura eventi terminata!", 60000)
+            Assert.Equal(1, p.Ui(Function() p.Form.lswMyEv.Items.Count))
         End Using
         IO.File.Delete(file)
     End Sub

@@ -87,10 +87,13 @@ Public Class FirmwareTest
         End Using
     End Sub
 
-    <Fact>
-    Public Sub DopoIlBlocco4SiPassaAl9EIl8VaPerUltimo()
+    ''' <summary>1536 records fill 12 blocks exactly, so the 13th, padding only, is skipped.</summary>
+    <Theory>
+    <InlineData(1500)>
+    <InlineData(1536)>
+    Public Sub DopoIlBlocco4SiPassaAl9EIl8VaPerUltimo(ByVal record As Integer)
         Dim attesi() As Byte = Nothing
-        Dim fw As String = Cifra(FileHex(1500, attesi))
+        Dim fw As String = Cifra(FileHex(record, attesi))
         Dim immagine As String = Path.GetTempFileName()
         Using d As New Dispositivo("--firmware-out", immagine), p As New Programma
             p.ApriPorta()
@@ -104,7 +107,7 @@ Public Class FirmwareTest
             Assert.Equal({"0", "1", "2", "3", "4", "9", "10", "11", "8"}, blocchi)
             Dim ricevuto As Byte() = File.ReadAllBytes(immagine)
             Assert.Equal(attesi.Take(5 * 1536), ricevuto.Take(5 * 1536))
-            Assert.Equal(attesi.Skip(8 * 1536), ricevuto.Skip(8 * 1536))
+            Assert.Equal(attesi.Skip(8 * 1536).Take(4 * 1536), ricevuto.Skip(8 * 1536))
         End Using
     End Sub
 

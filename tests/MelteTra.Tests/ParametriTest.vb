@@ -68,6 +68,13 @@ Public Class ParametriTest
             Assert.Equal("Pkt v.5.0", p.Ui(Function() p.Form.txtVersione.Text))
             Assert.Equal("", p.Ui(Function() p.Form.txtAPN.Text))
 
+            ' Input 1 reports in any state, and its state-on field is "open".
+            Dim record As Parametri = CType(GetType(formBase).GetField("downloadedPar", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(p.Form), Parametri).Clone()
+            record.TXSTATI(0) = CUShort(myGlobal.StatiDelta.Qualsiasi Or myGlobal.StatiDelta.StatoAperto)
+            p.Ui(Sub() GetType(formBase).GetMethod("InitTabPage", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(p.Form, {record}))
+            Assert.Equal(3, p.Ui(Function() p.Form.cbInp1.SelectedIndex))
+            Assert.Equal("APERTO", p.Ui(Function() p.Form.cbStOn1.Text))
+
             d.Spegni()
             p.Ui(Sub() p.Form.btnRead.PerformClick())
             Programma.Attendi(Function() p.Ui(Function() p.Form.lbl_Warning.Text).Contains("LETTURA FALLITA"))
