@@ -229,7 +229,7 @@ Partial Public Class formBase
                 ' Each match overwrites the one before, so the last matching bit wins, and any bit
                 ' of byte ixImg set below overrides byte ixImg+1. With chkEvent = 1 only one bit
                 ' is set across both bytes, so normally a single line matches.
-                If ImageEvents(ixImg + 1) And nBFLASH Then strevento(2) = "Test"
+                If ImageEvents(ixImg + 1) And &H80 Then strevento(2) = "Test"
 
                 If ImageEvents(ixImg) And &H8 Then strevento(2) = "LOW BATT"
                 If ImageEvents(ixImg) And &H0 Then strevento(2) = "STANDBY"
@@ -239,7 +239,7 @@ Partial Public Class formBase
                 If ImageEvents(ixImg) And &H1 Then strevento(2) = "FUORI AREA!"
                 If ImageEvents(ixImg) And &H2 Then strevento(2) = "Rientro In Area"
                 If ImageEvents(ixImg) And &H4 Then strevento(2) = "UOMO A TERRA O IMMOBILE"
-                If ImageEvents(ixImg) And nBFLASH Then strevento(2) = "TIME OUT TIMER"
+                If ImageEvents(ixImg) And &H80 Then strevento(2) = "TIME OUT TIMER"
 
             Else
                 Continue For
@@ -254,19 +254,19 @@ Partial Public Class formBase
                 ' The string is built from the high and masked low nibble of five bytes, followed
                 ' by six zeros. Dividing by 1000 below turns a leading part of 1234567890 into
                 ' 1234567890000 ms, which is 1234567890 seconds after 1970.
-                strevento(nMODEL) = ((ImageEvents(ixImg + 13) And &HF0) >> 4).ToString & _
-                    (ImageEvents(ixImg + 13) And nMODEL).ToString & _
+                strevento(15) = ((ImageEvents(ixImg + 13) And &HF0) >> 4).ToString & _
+                    (ImageEvents(ixImg + 13) And &HF).ToString & _
                     ((ImageEvents(ixImg + 14) And &HF0) >> 4).ToString & _
-                    (ImageEvents(ixImg + 14) And nMODEL).ToString & _
-                    ((ImageEvents(ixImg + nMODEL) And &HF0) >> 4).ToString & _
-                    (ImageEvents(ixImg + nMODEL) And nMODEL).ToString & _
+                    (ImageEvents(ixImg + 14) And &HF).ToString & _
+                    ((ImageEvents(ixImg + 15) And &HF0) >> 4).ToString & _
+                    (ImageEvents(ixImg + 15) And &HF).ToString & _
                     ((ImageEvents(ixImg + 16) And &HF0) >> 4).ToString & _
-                    (ImageEvents(ixImg + 16) And nMODEL).ToString & _
+                    (ImageEvents(ixImg + 16) And &HF).ToString & _
                     ((ImageEvents(ixImg + 17) And &HF0) >> 4).ToString & _
-                    (ImageEvents(ixImg + 17) And nMODEL).ToString & "000000"
+                    (ImageEvents(ixImg + 17) And &HF).ToString & "000000"
 
                 Try
-                    temp = Convert.ToInt64(strevento(nMODEL)) / 1000
+                    temp = Convert.ToInt64(strevento(15)) / 1000
                     ' The base date has no kind, so ToLocalTime treats it as UTC before shifting
                     ' it to local time. If the conversion fails, column 1 keeps "0".
                     strevento(1) = New Date(1970, 1, 1).AddMilliseconds(temp).ToLocalTime
@@ -275,20 +275,20 @@ Partial Public Class formBase
                 End Try
             Else
                 strevento(1) = "---"
-                strevento(nMODEL) = "---"
+                strevento(15) = "---"
             End If
 
             ' Each nibble plus &H30 becomes a character. Values 0..9 give digits, and a nibble of
             ' 10 gives 58, which the loop below turns into 44. For example, byte &H4A gives "4"
             ' and ",".
             MyBuf(0) = (((ImageEvents(ixImg + 19) And &HF0) >> 4) + &H30)
-            MyBuf(1) = ((ImageEvents(ixImg + 19) And nMODEL) + &H30)
+            MyBuf(1) = ((ImageEvents(ixImg + 19) And &HF) + &H30)
             MyBuf(2) = (((ImageEvents(ixImg + 20) And &HF0) >> 4) + &H30)
-            MyBuf(3) = ((ImageEvents(ixImg + 20) And nMODEL) + &H30)
+            MyBuf(3) = ((ImageEvents(ixImg + 20) And &HF) + &H30)
             MyBuf(4) = (((ImageEvents(ixImg + 21) And &HF0) >> 4) + &H30)
-            MyBuf(5) = ((ImageEvents(ixImg + 21) And nMODEL) + &H30)
+            MyBuf(5) = ((ImageEvents(ixImg + 21) And &HF) + &H30)
             MyBuf(6) = (((ImageEvents(ixImg + 22) And &HF0) >> 4) + &H30)
-            MyBuf(7) = ((ImageEvents(ixImg + 22) And nMODEL) + &H30)
+            MyBuf(7) = ((ImageEvents(ixImg + 22) And &HF) + &H30)
             MyBuf(8) = &H30
             MyBuf(9) = 0
             For j = 0 To 8
@@ -298,15 +298,15 @@ Partial Public Class formBase
             strevento(3) = Encoding.UTF8.GetString(MyBuf).Split(ChrW(0))(0)
 
             MyBuf(0) = (((ImageEvents(ixImg + 24) And &HF0) >> 4) + &H30)
-            MyBuf(1) = ((ImageEvents(ixImg + 24) And nMODEL) + &H30)
+            MyBuf(1) = ((ImageEvents(ixImg + 24) And &HF) + &H30)
             MyBuf(2) = (((ImageEvents(ixImg + 25) And &HF0) >> 4) + &H30)
-            MyBuf(3) = ((ImageEvents(ixImg + 25) And nMODEL) + &H30)
+            MyBuf(3) = ((ImageEvents(ixImg + 25) And &HF) + &H30)
             MyBuf(4) = (((ImageEvents(ixImg + 26) And &HF0) >> 4) + &H30)
-            MyBuf(5) = ((ImageEvents(ixImg + 26) And nMODEL) + &H30)
+            MyBuf(5) = ((ImageEvents(ixImg + 26) And &HF) + &H30)
             MyBuf(6) = (((ImageEvents(ixImg + 27) And &HF0) >> 4) + &H30)
-            MyBuf(7) = ((ImageEvents(ixImg + 27) And nMODEL) + &H30)
+            MyBuf(7) = ((ImageEvents(ixImg + 27) And &HF) + &H30)
             MyBuf(8) = (((ImageEvents(ixImg + 28) And &HF0) >> 4) + &H30)
-            MyBuf(9) = ((ImageEvents(ixImg + 28) And nMODEL) + &H30)
+            MyBuf(9) = ((ImageEvents(ixImg + 28) And &HF) + &H30)
             MyBuf(10) = 0
             For j = 0 To 9
                 If MyBuf(j) = 58 Then MyBuf(j) = 44
@@ -359,11 +359,11 @@ Partial Public Class formBase
 
 
             MyBuf(0) = (((ImageEvents(ixImg + 29) And &HF0) >> 4) + &H30)
-            MyBuf(1) = ((ImageEvents(ixImg + 29) And nMODEL) + &H30)
+            MyBuf(1) = ((ImageEvents(ixImg + 29) And &HF) + &H30)
             MyBuf(2) = (((ImageEvents(ixImg + 30) And &HF0) >> 4) + &H30)
-            MyBuf(3) = ((ImageEvents(ixImg + 30) And nMODEL) + &H30)
+            MyBuf(3) = ((ImageEvents(ixImg + 30) And &HF) + &H30)
             MyBuf(4) = (((ImageEvents(ixImg + 31) And &HF0) >> 4) + &H30)
-            MyBuf(5) = ((ImageEvents(ixImg + 31) And nMODEL) + &H30)
+            MyBuf(5) = ((ImageEvents(ixImg + 31) And &HF) + &H30)
             MyBuf(6) = 0
             For j = 0 To 5
                 If MyBuf(j) = 58 Then MyBuf(j) = 44

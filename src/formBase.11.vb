@@ -248,7 +248,7 @@ Partial Public Class formBase
                 z = 14
 
             ElseIf .CompareTo(0.015) < 0 Then
-                z = nMODEL
+                z = 15
 
             End If
         End With

@@ -592,7 +592,7 @@ Partial Public Class formBase
         Me.Label59.Location = New System.Drawing.Point(63, 36)
         Me.Label59.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.Label59.Name = "Label59"
-        Me.Label59.Size = New System.Drawing.Size(27, nMODEL)
+        Me.Label59.Size = New System.Drawing.Size(27, 15)
         Me.Label59.TabIndex = 857
         Me.Label59.Text = "File"
         Me.Label59.TextAlign = System.Drawing.ContentAlignment.MiddleLeft

@@ -26,7 +26,7 @@ Partial Public Class formBase
         Me.CheckBox8.Location = New System.Drawing.Point(816, 14)
         Me.CheckBox8.Margin = New System.Windows.Forms.Padding(4)
         Me.CheckBox8.Name = "CheckBox8"
-        Me.CheckBox8.Size = New System.Drawing.Size(nMODEL, 14)
+        Me.CheckBox8.Size = New System.Drawing.Size(15, 14)
         Me.CheckBox8.TabIndex = 155
         Me.CheckBox8.UseVisualStyleBackColor = True
         '
@@ -119,7 +119,7 @@ Partial Public Class formBase
         Me.CheckBox3.Location = New System.Drawing.Point(816, 14)
         Me.CheckBox3.Margin = New System.Windows.Forms.Padding(4)
         Me.CheckBox3.Name = "CheckBox3"
-        Me.CheckBox3.Size = New System.Drawing.Size(nMODEL, 14)
+        Me.CheckBox3.Size = New System.Drawing.Size(15, 14)
         Me.CheckBox3.TabIndex = 155
         Me.CheckBox3.UseVisualStyleBackColor = True
         '
@@ -211,7 +211,7 @@ Partial Public Class formBase
         Me.CheckBox4.Location = New System.Drawing.Point(816, 14)
         Me.CheckBox4.Margin = New System.Windows.Forms.Padding(4)
         Me.CheckBox4.Name = "CheckBox4"
-        Me.CheckBox4.Size = New System.Drawing.Size(nMODEL, 14)
+        Me.CheckBox4.Size = New System.Drawing.Size(15, 14)
         Me.CheckBox4.TabIndex = 155
         Me.CheckBox4.UseVisualStyleBackColor = True
         '
@@ -303,7 +303,7 @@ Partial Public Class formBase
         Me.CheckBox2.Location = New System.Drawing.Point(816, 14)
         Me.CheckBox2.Margin = New System.Windows.Forms.Padding(4)
         Me.CheckBox2.Name = "CheckBox2"
-        Me.CheckBox2.Size = New System.Drawing.Size(nMODEL, 14)
+        Me.CheckBox2.Size = New System.Drawing.Size(15, 14)
         Me.CheckBox2.TabIndex = 155
         Me.CheckBox2.UseVisualStyleBackColor = True
         '
@@ -423,7 +423,7 @@ Partial Public Class formBase
         Me.chkCond1.Location = New System.Drawing.Point(816, 14)
         Me.chkCond1.Margin = New System.Windows.Forms.Padding(4)
         Me.chkCond1.Name = "chkCond1"
-        Me.chkCond1.Size = New System.Drawing.Size(nMODEL, 14)
+        Me.chkCond1.Size = New System.Drawing.Size(15, 14)
         Me.chkCond1.TabIndex = 155
         Me.chkCond1.UseVisualStyleBackColor = True
         '
@@ -530,7 +530,7 @@ Partial Public Class formBase
         Me.Label71.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.Label71.Name = "Label71"
         Me.Label71.Size = New System.Drawing.Size(63, 12)
-        Me.Label71.TabIndex = nBFLASH
+        Me.Label71.TabIndex = 128
         Me.Label71.Text = "Tempo ON"
         Me.Label71.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '

@@ -116,7 +116,7 @@ Partial Class formBase
         Me.Label128.Location = New System.Drawing.Point(172, 90)
         Me.Label128.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.Label128.Name = "Label128"
-        Me.Label128.Size = New System.Drawing.Size(139, nMODEL)
+        Me.Label128.Size = New System.Drawing.Size(139, 15)
         Me.Label128.TabIndex = 799
         Me.Label128.Text = "[I tempi sono in secondi]"
         Me.Label128.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -130,7 +130,7 @@ Partial Class formBase
         Me.Label46.Location = New System.Drawing.Point(172, 67)
         Me.Label46.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.Label46.Name = "Label46"
-        Me.Label46.Size = New System.Drawing.Size(92, nMODEL)
+        Me.Label46.Size = New System.Drawing.Size(92, 15)
         Me.Label46.TabIndex = 849
         Me.Label46.Text = "Ritardo Allarme"
         Me.Label46.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -157,7 +157,7 @@ Partial Class formBase
         Me.Label45.Location = New System.Drawing.Point(172, 44)
         Me.Label45.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.Label45.Name = "Label45"
-        Me.Label45.Size = New System.Drawing.Size(108, nMODEL)
+        Me.Label45.Size = New System.Drawing.Size(108, 15)
         Me.Label45.TabIndex = 847
         Me.Label45.Text = "Ritardo Attivazione"
         Me.Label45.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -184,7 +184,7 @@ Partial Class formBase
         Me.Label4.Location = New System.Drawing.Point(172, 21)
         Me.Label4.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.Label4.Name = "Label4"
-        Me.Label4.Size = New System.Drawing.Size(64, nMODEL)
+        Me.Label4.Size = New System.Drawing.Size(64, 15)
         Me.Label4.TabIndex = 798
         Me.Label4.Text = "Sensibilità"
         Me.Label4.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -474,7 +474,7 @@ Partial Class formBase
         Me.Label9.Location = New System.Drawing.Point(7, 146)
         Me.Label9.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.Label9.Name = "Label9"
-        Me.Label9.Size = New System.Drawing.Size(166, nMODEL)
+        Me.Label9.Size = New System.Drawing.Size(166, 15)
         Me.Label9.TabIndex = 130
         Me.Label9.Text = "Tempo Immobilità consentita"
         Me.Label9.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -501,7 +501,7 @@ Partial Class formBase
         Me.Label18.Location = New System.Drawing.Point(7, 96)
         Me.Label18.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.Label18.Name = "Label18"
-        Me.Label18.Size = New System.Drawing.Size(185, nMODEL)
+        Me.Label18.Size = New System.Drawing.Size(185, 15)
         Me.Label18.TabIndex = 115
         Me.Label18.Text = "Massima Inclinazione ammessa"
         Me.Label18.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -542,7 +542,7 @@ Partial Class formBase
         Me.Label13.Location = New System.Drawing.Point(7, 121)
         Me.Label13.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.Label13.Name = "Label13"
-        Me.Label13.Size = New System.Drawing.Size(174, nMODEL)
+        Me.Label13.Size = New System.Drawing.Size(174, 15)
         Me.Label13.TabIndex = 123
         Me.Label13.Text = "Tempo Inclinazione consentita"
         Me.Label13.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -625,7 +625,7 @@ Partial Class formBase
         Me.Label34.Location = New System.Drawing.Point(382, 95)
         Me.Label34.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.Label34.Name = "Label34"
-        Me.Label34.Size = New System.Drawing.Size(28, nMODEL)
+        Me.Label34.Size = New System.Drawing.Size(28, 15)
         Me.Label34.TabIndex = 855
         Me.Label34.Text = "Led"
         Me.Label34.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -665,7 +665,7 @@ Partial Class formBase
         Me.Label80.Location = New System.Drawing.Point(382, 24)
         Me.Label80.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.Label80.Name = "Label80"
-        Me.Label80.Size = New System.Drawing.Size(79, nMODEL)
+        Me.Label80.Size = New System.Drawing.Size(79, 15)
         Me.Label80.TabIndex = 851
         Me.Label80.Text = "Con Vibracall"
         Me.Label80.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -679,7 +679,7 @@ Partial Class formBase
         Me.Label14.Location = New System.Drawing.Point(33, 24)
         Me.Label14.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.Label14.Name = "Label14"
-        Me.Label14.Size = New System.Drawing.Size(70, nMODEL)
+        Me.Label14.Size = New System.Drawing.Size(70, 15)
         Me.Label14.TabIndex = 850
         Me.Label14.Text = "Con Buzzer"
         Me.Label14.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -769,7 +769,7 @@ Partial Class formBase
         Me.Label16.BackColor = System.Drawing.Color.Transparent
         Me.Label16.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label16.ForeColor = System.Drawing.Color.MidnightBlue
-        Me.Label16.Location = New System.Drawing.Point(33, nBFLASH)
+        Me.Label16.Location = New System.Drawing.Point(33, 128)
         Me.Label16.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.Label16.Name = "Label16"
         Me.Label16.Size = New System.Drawing.Size(194, 13)
@@ -828,7 +828,7 @@ Partial Class formBase
         Me.Label151.Location = New System.Drawing.Point(720, 102)
         Me.Label151.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.Label151.Name = "Label151"
-        Me.Label151.Size = New System.Drawing.Size(103, nMODEL)
+        Me.Label151.Size = New System.Drawing.Size(103, 15)
         Me.Label151.TabIndex = 147
         Me.Label151.Text = "Intensità Vibracall"
         Me.Label151.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -842,7 +842,7 @@ Partial Class formBase
         Me.Label107.Location = New System.Drawing.Point(720, 59)
         Me.Label107.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.Label107.Name = "Label107"
-        Me.Label107.Size = New System.Drawing.Size(57, nMODEL)
+        Me.Label107.Size = New System.Drawing.Size(57, 15)
         Me.Label107.TabIndex = 812
         Me.Label107.Text = "Nota [Hz]"
         Me.Label107.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -916,7 +916,7 @@ Partial Class formBase
         Me.Label152.Location = New System.Drawing.Point(720, 31)
         Me.Label152.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.Label152.Name = "Label152"
-        Me.Label152.Size = New System.Drawing.Size(90, nMODEL)
+        Me.Label152.Size = New System.Drawing.Size(90, 15)
         Me.Label152.TabIndex = 149
         Me.Label152.Text = "Volume Buzzer"
         Me.Label152.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -930,7 +930,7 @@ Partial Class formBase
         Me.Label15.Location = New System.Drawing.Point(720, 129)
         Me.Label15.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.Label15.Name = "Label15"
-        Me.Label15.Size = New System.Drawing.Size(70, nMODEL)
+        Me.Label15.Size = New System.Drawing.Size(70, 15)
         Me.Label15.TabIndex = 138
         Me.Label15.Text = "Durata [ms]"
         Me.Label15.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -1062,7 +1062,7 @@ Partial Class formBase
         Me.Label150.Location = New System.Drawing.Point(149, 90)
         Me.Label150.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.Label150.Name = "Label150"
-        Me.Label150.Size = New System.Drawing.Size(292, nMODEL)
+        Me.Label150.Size = New System.Drawing.Size(292, 15)
         Me.Label150.TabIndex = 144
         Me.Label150.Text = "Tempo di Preavviso prima della Scadenza del Timer"
         Me.Label150.TextAlign = System.Drawing.ContentAlignment.MiddleLeft

@@ -704,13 +704,13 @@ Partial Public Class formBase
         Dim result As Boolean
 
         ' Two bytes longer than the 15 copied. The extra zero bytes are decoded with the rest.
-        Dim TmpImg2(nMODEL + 1) As Byte
+        Dim TmpImg2(16) As Byte
         Dim trg2 As Parametri
 
         trg2 = clsPar
 
         Try
-            System.Array.Copy(buf, ixsource, TmpImg2, 0, nMODEL)
+            System.Array.Copy(buf, ixsource, TmpImg2, 0, 15)
 
             trg2.IMEI = System.Text.Encoding.UTF8.GetString(TmpImg2)
             trg2.TrimAtNul()

@@ -85,7 +85,7 @@ Partial Class formBase
         Me.txtDataProduct.ForeColor = System.Drawing.Color.MidnightBlue
         Me.txtDataProduct.Location = New System.Drawing.Point(141, 70)
         Me.txtDataProduct.Margin = New System.Windows.Forms.Padding(4, 5, 4, 5)
-        Me.txtDataProduct.MaxLength = nMODEL
+        Me.txtDataProduct.MaxLength = 15
         Me.txtDataProduct.Name = "txtDataProduct"
         Me.txtDataProduct.Size = New System.Drawing.Size(153, 21)
         Me.txtDataProduct.TabIndex = 120
@@ -414,7 +414,7 @@ Partial Class formBase
         Me.Label136.Enabled = False
         Me.Label136.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.2!, System.Drawing.FontStyle.Italic, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label136.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(64, Byte), Integer))
-        Me.Label136.Location = New System.Drawing.Point(768, nMODEL)
+        Me.Label136.Location = New System.Drawing.Point(768, 15)
         Me.Label136.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.Label136.Name = "Label136"
         Me.Label136.Size = New System.Drawing.Size(55, 17)
@@ -428,10 +428,10 @@ Partial Class formBase
         Me.lblchk4.BackColor = System.Drawing.Color.Transparent
         Me.lblchk4.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblchk4.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(64, Byte), Integer))
-        Me.lblchk4.Location = New System.Drawing.Point(nMODEL, 403)
+        Me.lblchk4.Location = New System.Drawing.Point(15, 403)
         Me.lblchk4.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.lblchk4.Name = "lblchk4"
-        Me.lblchk4.Size = New System.Drawing.Size(335, nMODEL)
+        Me.lblchk4.Size = New System.Drawing.Size(335, 15)
         Me.lblchk4.TabIndex = 796
         Me.lblchk4.Text = "Tempo di mantenimento dello stesso IP [secondi, tipico 600]"
         Me.lblchk4.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -550,10 +550,10 @@ Partial Class formBase
         Me.lblchk1.BackColor = System.Drawing.Color.Transparent
         Me.lblchk1.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblchk1.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(64, Byte), Integer))
-        Me.lblchk1.Location = New System.Drawing.Point(nMODEL, 382)
+        Me.lblchk1.Location = New System.Drawing.Point(15, 382)
         Me.lblchk1.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.lblchk1.Name = "lblchk1"
-        Me.lblchk1.Size = New System.Drawing.Size(274, nMODEL)
+        Me.lblchk1.Size = New System.Drawing.Size(274, 15)
         Me.lblchk1.TabIndex = 159
         Me.lblchk1.Text = "Intervallo check stato modem [secondi, tipico=20]"
         Me.lblchk1.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -623,7 +623,7 @@ Partial Class formBase
         Me.Label243.Location = New System.Drawing.Point(517, 326)
         Me.Label243.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.Label243.Name = "Label243"
-        Me.Label243.Size = New System.Drawing.Size(257, nMODEL)
+        Me.Label243.Size = New System.Drawing.Size(257, 15)
         Me.Label243.TabIndex = 220
         Me.Label243.Text = "Tempo tipico GPS ON senza caricabatteria (s)"
         Me.Label243.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -652,7 +652,7 @@ Partial Class formBase
         Me.Label242.Location = New System.Drawing.Point(517, 345)
         Me.Label242.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.Label242.Name = "Label242"
-        Me.Label242.Size = New System.Drawing.Size(265, nMODEL)
+        Me.Label242.Size = New System.Drawing.Size(265, 15)
         Me.Label242.TabIndex = 222
         Me.Label242.Text = "Tempo tipico GPS OFF senza caricabatteria  (s)" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10)
         Me.Label242.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -681,7 +681,7 @@ Partial Class formBase
         Me.Label239.Location = New System.Drawing.Point(12, 291)
         Me.Label239.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.Label239.Name = "Label239"
-        Me.Label239.Size = New System.Drawing.Size(285, nMODEL)
+        Me.Label239.Size = New System.Drawing.Size(285, 15)
         Me.Label239.TabIndex = 212
         Me.Label239.Text = "Max. num. messaggi consec. per set Fix non valido"
         Me.Label239.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -709,7 +709,7 @@ Partial Class formBase
         Me.Label247.Location = New System.Drawing.Point(517, 364)
         Me.Label247.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.Label247.Name = "Label247"
-        Me.Label247.Size = New System.Drawing.Size(290, nMODEL)
+        Me.Label247.Size = New System.Drawing.Size(290, 15)
         Me.Label247.TabIndex = 224
         Me.Label247.Text = "Max. tempo di PKT fermo per spegnimento GPS  (s)" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10)
         Me.Label247.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -737,7 +737,7 @@ Partial Class formBase
         Me.Label245.Location = New System.Drawing.Point(517, 403)
         Me.Label245.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.Label245.Name = "Label245"
-        Me.Label245.Size = New System.Drawing.Size(280, nMODEL)
+        Me.Label245.Size = New System.Drawing.Size(280, 15)
         Me.Label245.TabIndex = 228
         Me.Label245.Text = "Tempo pressione Tasti 2 e 3 per login e logout  (s)" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10)
         Me.Label245.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -803,7 +803,7 @@ Partial Class formBase
         Me.Label240.Location = New System.Drawing.Point(12, 311)
         Me.Label240.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.Label240.Name = "Label240"
-        Me.Label240.Size = New System.Drawing.Size(271, nMODEL)
+        Me.Label240.Size = New System.Drawing.Size(271, 15)
         Me.Label240.TabIndex = 214
         Me.Label240.Text = "Max. num. messaggi incomprensibili x reinit gps"
         Me.Label240.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -818,7 +818,7 @@ Partial Class formBase
         Me.Label246.Location = New System.Drawing.Point(517, 384)
         Me.Label246.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.Label246.Name = "Label246"
-        Me.Label246.Size = New System.Drawing.Size(221, nMODEL)
+        Me.Label246.Size = New System.Drawing.Size(221, 15)
         Me.Label246.TabIndex = 226
         Me.Label246.Text = "Tempo di GPS ON in STOPMODE  (nu)"
         Me.Label246.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -901,7 +901,7 @@ Partial Class formBase
         Me.Label241.Location = New System.Drawing.Point(12, 330)
         Me.Label241.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.Label241.Name = "Label241"
-        Me.Label241.Size = New System.Drawing.Size(279, nMODEL)
+        Me.Label241.Size = New System.Drawing.Size(279, 15)
         Me.Label241.TabIndex = 216
         Me.Label241.Text = "Max. tempo di mancato fix   x set fix non valido  (s)" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10)
         Me.Label241.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -1012,7 +1012,7 @@ Partial Class formBase
         Me.Label244.Location = New System.Drawing.Point(12, 350)
         Me.Label244.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.Label244.Name = "Label244"
-        Me.Label244.Size = New System.Drawing.Size(208, nMODEL)
+        Me.Label244.Size = New System.Drawing.Size(208, 15)
         Me.Label244.TabIndex = 218
         Me.Label244.Text = "Periodicità richiesta time alla rete  (s)" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10)
         Me.Label244.TextAlign = System.Drawing.ContentAlignment.MiddleLeft

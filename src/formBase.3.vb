@@ -24,14 +24,14 @@ Partial Public Class formBase
         Dim ixOriginal As Integer = ixsource
         ' appBuf is reused as scratch for every field, and each conversion reads from its index 0,
         ' so each copy must land at offset 0.
-        Dim appBuf(nBFLASH - 1) As Byte
+        Dim appBuf(127) As Byte
 
         '1) verifica se sono prametri PKT o GPRS
         Array.Copy(buf, ixsource, appBuf, 0, 16)
-        ' Any byte equal to 255 at positions 0 to nMODEL of the image rejects it as PKT
+        ' Any byte equal to 255 at positions 0 to 15 of the image rejects it as PKT
         ' parameters. In that case clsPar is left untouched and False is returned. The 16 bytes
         ' copied for this test are the eight words MODEL through FREEWORD3.
-        For i = 0 To nMODEL
+        For i = 0 To 15
             If appBuf(i) = 255 Then ipPKT = False : Exit For
         Next i
         If ipPKT = False Then Return False
@@ -76,9 +76,9 @@ Partial Public Class formBase
                 .IDENT = BitConverter.ToUInt32(appBuf, 0)
                 Array.Copy(buf, ixsource, appBuf, 0, 16)
                 .DATAPROD = System.Text.Encoding.UTF8.GetString(appBuf)
-                ' The cleared byte is at offset nMODEL inside the 16-byte DATAPROD field of buf,
+                ' The cleared byte is at offset 15 inside the 16-byte DATAPROD field of buf,
                 ' and the string above was decoded before this write.
-                buf(ixsource + nMODEL) = CByte(0)
+                buf(ixsource + 15) = CByte(0)
                 ixsource += 16
 
                 Array.Copy(buf, ixsource, appBuf, 0, 4)
@@ -795,9 +795,9 @@ Partial Public Class formBase
 
                 Array.Copy(buf, ixsource, appBuf, 0, 16)
                 .IMEI = System.Text.Encoding.UTF8.GetString(appBuf)
-                ' As with DATAPROD, the cleared byte is at offset nMODEL of the 16-byte IMEI
+                ' As with DATAPROD, the cleared byte is at offset 15 of the 16-byte IMEI
                 ' field.
-                buf(ixsource + nMODEL) = CByte(0)
+                buf(ixsource + 15) = CByte(0)
                 ixsource += 16
 
                 Array.Copy(buf, ixsource, appBuf, 0, 2)

@@ -192,7 +192,7 @@ Partial Class formBase
         Me.txtVersionProduct.ForeColor = System.Drawing.Color.MidnightBlue
         Me.txtVersionProduct.Location = New System.Drawing.Point(739, 42)
         Me.txtVersionProduct.Margin = New System.Windows.Forms.Padding(4, 5, 4, 5)
-        Me.txtVersionProduct.MaxLength = nMODEL
+        Me.txtVersionProduct.MaxLength = 15
         Me.txtVersionProduct.Name = "txtVersionProduct"
         Me.txtVersionProduct.Size = New System.Drawing.Size(181, 21)
         Me.txtVersionProduct.TabIndex = 187
@@ -814,7 +814,7 @@ Partial Class formBase
         Me.CheckBox1.Location = New System.Drawing.Point(816, 14)
         Me.CheckBox1.Margin = New System.Windows.Forms.Padding(4)
         Me.CheckBox1.Name = "CheckBox1"
-        Me.CheckBox1.Size = New System.Drawing.Size(nMODEL, 14)
+        Me.CheckBox1.Size = New System.Drawing.Size(15, 14)
         Me.CheckBox1.TabIndex = 155
         Me.CheckBox1.UseVisualStyleBackColor = True
         '
@@ -923,7 +923,7 @@ Partial Class formBase
         Me.CheckBox5.Location = New System.Drawing.Point(816, 14)
         Me.CheckBox5.Margin = New System.Windows.Forms.Padding(4)
         Me.CheckBox5.Name = "CheckBox5"
-        Me.CheckBox5.Size = New System.Drawing.Size(nMODEL, 14)
+        Me.CheckBox5.Size = New System.Drawing.Size(15, 14)
         Me.CheckBox5.TabIndex = 155
         Me.CheckBox5.UseVisualStyleBackColor = True
         '
@@ -1017,7 +1017,7 @@ Partial Class formBase
         Me.CheckBox6.Location = New System.Drawing.Point(816, 14)
         Me.CheckBox6.Margin = New System.Windows.Forms.Padding(4)
         Me.CheckBox6.Name = "CheckBox6"
-        Me.CheckBox6.Size = New System.Drawing.Size(nMODEL, 14)
+        Me.CheckBox6.Size = New System.Drawing.Size(15, 14)
         Me.CheckBox6.TabIndex = 155
         Me.CheckBox6.UseVisualStyleBackColor = True
         '
@@ -1111,7 +1111,7 @@ Partial Class formBase
         Me.CheckBox7.Location = New System.Drawing.Point(816, 14)
         Me.CheckBox7.Margin = New System.Windows.Forms.Padding(4)
         Me.CheckBox7.Name = "CheckBox7"
-        Me.CheckBox7.Size = New System.Drawing.Size(nMODEL, 14)
+        Me.CheckBox7.Size = New System.Drawing.Size(15, 14)
         Me.CheckBox7.TabIndex = 155
         Me.CheckBox7.UseVisualStyleBackColor = True
         '

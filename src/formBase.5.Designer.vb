@@ -155,7 +155,7 @@ Partial Class formBase
         Me.Label31.Location = New System.Drawing.Point(5, 3)
         Me.Label31.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.Label31.Name = "Label31"
-        Me.Label31.Size = New System.Drawing.Size(83, Me.nMODEL)
+        Me.Label31.Size = New System.Drawing.Size(83, 15)
         Me.Label31.TabIndex = 799
         Me.Label31.Text = "RETTANGOLO"
         Me.Label31.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -183,7 +183,7 @@ Partial Class formBase
         Me.Label182.Location = New System.Drawing.Point(5, 19)
         Me.Label182.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.Label182.Name = "Label182"
-        Me.Label182.Size = New System.Drawing.Size(42, Me.nMODEL)
+        Me.Label182.Size = New System.Drawing.Size(42, 15)
         Me.Label182.TabIndex = 565
         Me.Label182.Text = "Lat. X1"
         Me.Label182.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -225,7 +225,7 @@ Partial Class formBase
         Me.Label185.Location = New System.Drawing.Point(5, 56)
         Me.Label185.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.Label185.Name = "Label185"
-        Me.Label185.Size = New System.Drawing.Size(42, Me.nMODEL)
+        Me.Label185.Size = New System.Drawing.Size(42, 15)
         Me.Label185.TabIndex = 569
         Me.Label185.Text = "Lat. X2"
         Me.Label185.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -239,7 +239,7 @@ Partial Class formBase
         Me.Label183.Location = New System.Drawing.Point(4, 38)
         Me.Label183.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.Label183.Name = "Label183"
-        Me.Label183.Size = New System.Drawing.Size(44, Me.nMODEL)
+        Me.Label183.Size = New System.Drawing.Size(44, 15)
         Me.Label183.TabIndex = 567
         Me.Label183.Text = "Lng. Y1"
         Me.Label183.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -253,7 +253,7 @@ Partial Class formBase
         Me.Label184.Location = New System.Drawing.Point(4, 75)
         Me.Label184.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.Label184.Name = "Label184"
-        Me.Label184.Size = New System.Drawing.Size(44, Me.nMODEL)
+        Me.Label184.Size = New System.Drawing.Size(44, 15)
         Me.Label184.TabIndex = 571
         Me.Label184.Text = "Lng. Y2"
         Me.Label184.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -320,7 +320,7 @@ Partial Class formBase
         Me.Label28.Location = New System.Drawing.Point(6, 20)
         Me.Label28.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.Label28.Name = "Label28"
-        Me.Label28.Size = New System.Drawing.Size(103, Me.nMODEL)
+        Me.Label28.Size = New System.Drawing.Size(103, 15)
         Me.Label28.TabIndex = 797
         Me.Label28.Text = "N° Vertici [max. 12]"
         Me.Label28.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -334,7 +334,7 @@ Partial Class formBase
         Me.Label24.Location = New System.Drawing.Point(4, 3)
         Me.Label24.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.Label24.Name = "Label24"
-        Me.Label24.Size = New System.Drawing.Size(69, Me.nMODEL)
+        Me.Label24.Size = New System.Drawing.Size(69, 15)
         Me.Label24.TabIndex = 798
         Me.Label24.Text = "POLIGONO"
         Me.Label24.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -698,7 +698,7 @@ Partial Class formBase
         Me.Label10.Location = New System.Drawing.Point(4, 42)
         Me.Label10.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.Label10.Name = "Label10"
-        Me.Label10.Size = New System.Drawing.Size(55, Me.nMODEL)
+        Me.Label10.Size = New System.Drawing.Size(55, 15)
         Me.Label10.TabIndex = 565
         Me.Label10.Text = "Latitudine"
         Me.Label10.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -712,7 +712,7 @@ Partial Class formBase
         Me.Label23.Location = New System.Drawing.Point(89, 42)
         Me.Label23.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.Label23.Name = "Label23"
-        Me.Label23.Size = New System.Drawing.Size(64, Me.nMODEL)
+        Me.Label23.Size = New System.Drawing.Size(64, 15)
         Me.Label23.TabIndex = 567
         Me.Label23.Text = "Longitudine"
         Me.Label23.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -742,7 +742,7 @@ Partial Class formBase
         Me.Label21.Location = New System.Drawing.Point(4, 3)
         Me.Label21.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.Label21.Name = "Label21"
-        Me.Label21.Size = New System.Drawing.Size(59, Me.nMODEL)
+        Me.Label21.Size = New System.Drawing.Size(59, 15)
         Me.Label21.TabIndex = 797
         Me.Label21.Text = "CERCHIO"
         Me.Label21.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -770,7 +770,7 @@ Partial Class formBase
         Me.Label189.Location = New System.Drawing.Point(5, 56)
         Me.Label189.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.Label189.Name = "Label189"
-        Me.Label189.Size = New System.Drawing.Size(60, Me.nMODEL)
+        Me.Label189.Size = New System.Drawing.Size(60, 15)
         Me.Label189.TabIndex = 578
         Me.Label189.Text = "raggio [m]"
         Me.Label189.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -784,7 +784,7 @@ Partial Class formBase
         Me.Label188.Location = New System.Drawing.Point(5, 37)
         Me.Label188.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.Label188.Name = "Label188"
-        Me.Label188.Size = New System.Drawing.Size(62, Me.nMODEL)
+        Me.Label188.Size = New System.Drawing.Size(62, 15)
         Me.Label188.TabIndex = 576
         Me.Label188.Text = "Lng. centro"
         Me.Label188.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -825,7 +825,7 @@ Partial Class formBase
         Me.Label187.Location = New System.Drawing.Point(5, 19)
         Me.Label187.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.Label187.Name = "Label187"
-        Me.Label187.Size = New System.Drawing.Size(59, Me.nMODEL)
+        Me.Label187.Size = New System.Drawing.Size(59, 15)
         Me.Label187.TabIndex = 574
         Me.Label187.Text = "Lat. centro"
         Me.Label187.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -1030,7 +1030,7 @@ Partial Class formBase
         Me.Label113.Location = New System.Drawing.Point(483, 175)
         Me.Label113.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.Label113.Name = "Label113"
-        Me.Label113.Size = New System.Drawing.Size(36, Me.nMODEL)
+        Me.Label113.Size = New System.Drawing.Size(36, 15)
         Me.Label113.TabIndex = 169
         Me.Label113.Text = "Porta"
         Me.Label113.TextAlign = System.Drawing.ContentAlignment.MiddleLeft

@@ -493,7 +493,7 @@ Partial Public Class formBase
                     If (.BITMAPGPRS And 16) > 0 Then rbAlwaysLocate.Checked = True
                     If (.BITMAPGPRS And 32) > 0 Then chkOption5.Checked = True
                     If (.BITMAPGPRS And 64) > 0 Then chkGeofence.Checked = True
-                    If (.BITMAPGPRS And nBFLASH) > 0 Then chkTrackOnAlarm.Checked = True
+                    If (.BITMAPGPRS And 128) > 0 Then chkTrackOnAlarm.Checked = True
                     If (.BITMAPGPRS And 256) > 0 Then chkTrackPark.Checked = True
                     If (.BITMAPGPRS And 1024) > 0 Then chkTrackSos.Checked = True
 
@@ -551,8 +551,8 @@ Partial Public Class formBase
                     chkSOS4.Checked = (.TXINFOSMS(3) And 1)
                     chkMOVEON1.Checked = (.TXINFOSMS(0) And 2048)
                     chkMOVEON2.Checked = (.TXINFOSMS(1) And 2048)
-                    chkMOVE1.Checked = (.TXINFOSMS(0) And nBFLASH)
-                    chkMOVE2.Checked = (.TXINFOSMS(1) And nBFLASH)
+                    chkMOVE1.Checked = (.TXINFOSMS(0) And 128)
+                    chkMOVE2.Checked = (.TXINFOSMS(1) And 128)
                     chkMOVEOFF1.Checked = (.TXINFOSMS(0) And 4096)
                     chkMOVEOFF2.Checked = (.TXINFOSMS(1) And 4096)
                     chkPOSIZ1.Checked = (.TXINFOSMS(0) And 64)
@@ -660,7 +660,7 @@ Partial Public Class formBase
                         chkAmbient1.Checked = .FLAGASCOLTO And 1
                         chkAmbient2.Checked = .FLAGASCOLTO And 2
                         chkAmbient5.Checked = .FLAGASCOLTO And 16
-                        chkEnableSmsServer.Checked = .FLAGASCOLTO And nBFLASH
+                        chkEnableSmsServer.Checked = .FLAGASCOLTO And 128
                         txtAscolto.Text = (.TIMEASCOLTO \ 60).ToString()
                         txtPIN.Enabled = True
                         lblPIN.Enabled = True

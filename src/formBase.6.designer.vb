@@ -124,7 +124,7 @@ Partial Class formBase
         Me.Label12.Location = New System.Drawing.Point(80, 12)
         Me.Label12.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.Label12.Name = "Label12"
-        Me.Label12.Size = New System.Drawing.Size(212, nMODEL)
+        Me.Label12.Size = New System.Drawing.Size(212, 15)
         Me.Label12.TabIndex = 823
         Me.Label12.Text = "N° ripetizioni dei Messaggi di Allarme"
         Me.Label12.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -224,7 +224,7 @@ Partial Class formBase
         Me.Label148.Location = New System.Drawing.Point(80, 65)
         Me.Label148.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.Label148.Name = "Label148"
-        Me.Label148.Size = New System.Drawing.Size(130, nMODEL)
+        Me.Label148.Size = New System.Drawing.Size(130, 15)
         Me.Label148.TabIndex = 811
         Me.Label148.Text = "N° di telefono Utente 2"
         Me.Label148.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -239,7 +239,7 @@ Partial Class formBase
         Me.lblAscolto.Location = New System.Drawing.Point(611, 51)
         Me.lblAscolto.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.lblAscolto.Name = "lblAscolto"
-        Me.lblAscolto.Size = New System.Drawing.Size(181, nMODEL)
+        Me.lblAscolto.Size = New System.Drawing.Size(181, 15)
         Me.lblAscolto.TabIndex = 818
         Me.lblAscolto.Text = "Massima durata ascolto [minuti]"
         Me.lblAscolto.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -267,7 +267,7 @@ Partial Class formBase
         Me.Label141.Location = New System.Drawing.Point(80, 37)
         Me.Label141.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.Label141.Name = "Label141"
-        Me.Label141.Size = New System.Drawing.Size(130, nMODEL)
+        Me.Label141.Size = New System.Drawing.Size(130, 15)
         Me.Label141.TabIndex = 810
         Me.Label141.Text = "N° di telefono Utente 1"
         Me.Label141.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -281,7 +281,7 @@ Partial Class formBase
         Me.Label131.Location = New System.Drawing.Point(80, 9)
         Me.Label131.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.Label131.Name = "Label131"
-        Me.Label131.Size = New System.Drawing.Size(155, nMODEL)
+        Me.Label131.Size = New System.Drawing.Size(155, 15)
         Me.Label131.TabIndex = 172
         Me.Label131.Text = "N° della Centrale Operativa"
         Me.Label131.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -328,7 +328,7 @@ Partial Class formBase
         Me.Label119.Location = New System.Drawing.Point(705, 109)
         Me.Label119.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.Label119.Name = "Label119"
-        Me.Label119.Size = New System.Drawing.Size(68, nMODEL)
+        Me.Label119.Size = New System.Drawing.Size(68, 15)
         Me.Label119.TabIndex = 157
         Me.Label119.Text = "In 30 giorni"
         Me.Label119.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -372,7 +372,7 @@ Partial Class formBase
         Me.Label120.Location = New System.Drawing.Point(412, 109)
         Me.Label120.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.Label120.Name = "Label120"
-        Me.Label120.Size = New System.Drawing.Size(122, nMODEL)
+        Me.Label120.Size = New System.Drawing.Size(122, 15)
         Me.Label120.TabIndex = 155
         Me.Label120.Text = "In 24 ore consecutive"
         Me.Label120.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -414,7 +414,7 @@ Partial Class formBase
         Me.Label121.Location = New System.Drawing.Point(21, 109)
         Me.Label121.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.Label121.Name = "Label121"
-        Me.Label121.Size = New System.Drawing.Size(249, nMODEL)
+        Me.Label121.Size = New System.Drawing.Size(249, 15)
         Me.Label121.TabIndex = 153
         Me.Label121.Text = "N° MASSIMO SMS:         In 2 ore consecutive"
         Me.Label121.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -575,7 +575,7 @@ Partial Class formBase
         Me.Label7.Location = New System.Drawing.Point(626, 11)
         Me.Label7.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.Label7.Name = "Label7"
-        Me.Label7.Size = New System.Drawing.Size(221, nMODEL)
+        Me.Label7.Size = New System.Drawing.Size(221, 15)
         Me.Label7.TabIndex = 844
         Me.Label7.Text = "Testo degli SMS [Massimo 28 caratteri]"
         Me.Label7.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -589,7 +589,7 @@ Partial Class formBase
         Me.Label70.Location = New System.Drawing.Point(330, 11)
         Me.Label70.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.Label70.Name = "Label70"
-        Me.Label70.Size = New System.Drawing.Size(232, nMODEL)
+        Me.Label70.Size = New System.Drawing.Size(232, 15)
         Me.Label70.TabIndex = 820
         Me.Label70.Text = "Selezione eventi da trasmettere con SMS"
         Me.Label70.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -784,7 +784,7 @@ Partial Class formBase
         Me.Label179.Location = New System.Drawing.Point(6, 33)
         Me.Label179.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.Label179.Name = "Label179"
-        Me.Label179.Size = New System.Drawing.Size(119, nMODEL)
+        Me.Label179.Size = New System.Drawing.Size(119, 15)
         Me.Label179.TabIndex = 169
         Me.Label179.Text = "Nick Name per SMS"
         Me.Label179.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -798,7 +798,7 @@ Partial Class formBase
         Me.Label89.Location = New System.Drawing.Point(6, 64)
         Me.Label89.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.Label89.Name = "Label89"
-        Me.Label89.Size = New System.Drawing.Size(159, nMODEL)
+        Me.Label89.Size = New System.Drawing.Size(159, 15)
         Me.Label89.TabIndex = 117
         Me.Label89.Text = "Password SMS di comando"
         Me.Label89.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -843,7 +843,7 @@ Partial Class formBase
         Me.Label3.Location = New System.Drawing.Point(625, 95)
         Me.Label3.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.Label3.Name = "Label3"
-        Me.Label3.Size = New System.Drawing.Size(63, nMODEL)
+        Me.Label3.Size = New System.Drawing.Size(63, 15)
         Me.Label3.TabIndex = 813
         Me.Label3.Text = "Fuori Area"
         Me.Label3.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -889,7 +889,7 @@ Partial Class formBase
         Me.Label210.Location = New System.Drawing.Point(625, 145)
         Me.Label210.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.Label210.Name = "Label210"
-        Me.Label210.Size = New System.Drawing.Size(70, nMODEL)
+        Me.Label210.Size = New System.Drawing.Size(70, 15)
         Me.Label210.TabIndex = 201
         Me.Label210.Text = "Parcheggio"
         Me.Label210.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -903,7 +903,7 @@ Partial Class formBase
         Me.Label205.Location = New System.Drawing.Point(625, 120)
         Me.Label205.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.Label205.Name = "Label205"
-        Me.Label205.Size = New System.Drawing.Size(83, nMODEL)
+        Me.Label205.Size = New System.Drawing.Size(83, 15)
         Me.Label205.TabIndex = 193
         Me.Label205.Text = "Uomo a Terra"
         Me.Label205.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -949,7 +949,7 @@ Partial Class formBase
         Me.Label211.Location = New System.Drawing.Point(625, 70)
         Me.Label211.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.Label211.Name = "Label211"
-        Me.Label211.Size = New System.Drawing.Size(68, nMODEL)
+        Me.Label211.Size = New System.Drawing.Size(68, 15)
         Me.Label211.TabIndex = 199
         Me.Label211.Text = "Movimento"
         Me.Label211.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -963,7 +963,7 @@ Partial Class formBase
         Me.Label206.Location = New System.Drawing.Point(625, 170)
         Me.Label206.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.Label206.Name = "Label206"
-        Me.Label206.Size = New System.Drawing.Size(61, nMODEL)
+        Me.Label206.Size = New System.Drawing.Size(61, 15)
         Me.Label206.TabIndex = 191
         Me.Label206.Text = "Posizione"
         Me.Label206.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -977,7 +977,7 @@ Partial Class formBase
         Me.Label198.Location = New System.Drawing.Point(625, 45)
         Me.Label198.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.Label198.Name = "Label198"
-        Me.Label198.Size = New System.Drawing.Size(83, nMODEL)
+        Me.Label198.Size = New System.Drawing.Size(83, 15)
         Me.Label198.TabIndex = 179
         Me.Label198.Text = "SOS generico"
         Me.Label198.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -1028,7 +1028,7 @@ Partial Class formBase
         Me.Label199.Location = New System.Drawing.Point(24, 499)
         Me.Label199.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.Label199.Name = "Label199"
-        Me.Label199.Size = New System.Drawing.Size(30, nMODEL)
+        Me.Label199.Size = New System.Drawing.Size(30, 15)
         Me.Label199.TabIndex = 181
         Me.Label199.Text = "Test"
         Me.Label199.TextAlign = System.Drawing.ContentAlignment.MiddleLeft

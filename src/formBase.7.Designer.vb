@@ -276,7 +276,7 @@ Partial Class formBase
         Me.Label81.AutoSize = True
         Me.Label81.Location = New System.Drawing.Point(8, 8)
         Me.Label81.Name = "Label81"
-        Me.Label81.Size = New System.Drawing.Size(24, nMODEL)
+        Me.Label81.Size = New System.Drawing.Size(24, 15)
         Me.Label81.TabIndex = 794
         Me.Label81.Text = "Tot"
         '
@@ -285,7 +285,7 @@ Partial Class formBase
         Me.Label82.AutoSize = True
         Me.Label82.Location = New System.Drawing.Point(93, 8)
         Me.Label82.Name = "Label82"
-        Me.Label82.Size = New System.Drawing.Size(26, nMODEL)
+        Me.Label82.Size = New System.Drawing.Size(26, 15)
         Me.Label82.TabIndex = 796
         Me.Label82.Text = "Par"
         '
@@ -294,7 +294,7 @@ Partial Class formBase
         Me.Label77.AutoSize = True
         Me.Label77.Location = New System.Drawing.Point(168, 9)
         Me.Label77.Name = "Label77"
-        Me.Label77.Size = New System.Drawing.Size(46, nMODEL)
+        Me.Label77.Size = New System.Drawing.Size(46, 15)
         Me.Label77.TabIndex = 788
         Me.Label77.Text = "Interval"
         '

@@ -528,7 +528,7 @@ Partial Public Class formBase
                     If (chkAmbient1.Checked = True) Then .FLAGASCOLTO = .FLAGASCOLTO Or 1
                     If (chkAmbient2.Checked = True) Then .FLAGASCOLTO = .FLAGASCOLTO Or 2
                     If (chkAmbient5.Checked = True) Then .FLAGASCOLTO = .FLAGASCOLTO Or 16
-                    If (chkEnableSmsServer.Checked = True) Then .FLAGASCOLTO = .FLAGASCOLTO Or nBFLASH
+                    If (chkEnableSmsServer.Checked = True) Then .FLAGASCOLTO = .FLAGASCOLTO Or 128
                     .SETMICROPHONE = txtSetMIC.Text
                 End If
 
