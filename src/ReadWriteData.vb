@@ -30,10 +30,8 @@ Public Class ReadWriteData
     ''' payload from byte 18 is padded up to a whole multiple of 256 bytes.
     ''' </summary>
     Public Function WriteEEPROM(ByVal myEEP As clsEEPROM, ByRef Buf() As Byte, ByRef ix As Integer) As Boolean
-        Dim jx, nc, resto As Integer
-        Dim clen() As Byte
+        Dim nc, resto As Integer
         Dim j As Integer
-        Dim chk As UInteger
         Dim bTmp() As Byte
         Dim ln As Integer
         ' Array.Clear throws if Buf is shorter than 513 bytes. Bytes that are skipped below rather
@@ -200,8 +198,6 @@ Public Class ReadWriteData
     ''' </summary>
     Function WriteParIoT(ByRef mydep As Parametri, ByRef Buf() As Byte, ByRef ix As Integer, ByVal banco As Integer) As Boolean
         Dim k, j, nc, resto As Integer
-        Dim clen() As Byte
-        Dim chk As UInteger
         Dim bTmp() As Byte
         Dim ln As Integer
 
@@ -842,8 +838,6 @@ Public Class ReadWriteData
     ''' </summary>
     Public Function WriteParameters(ByRef mydep As Parametri, ByRef Buf() As Byte, ByRef ix As Integer, ByVal banco As Integer) As Boolean
         Dim k, j, nc, resto As Integer
-        Dim clen() As Byte
-        Dim chk As UInteger
         Dim bTmp() As Byte
         Dim ln As Integer
 
@@ -2220,9 +2214,6 @@ Public Class ReadWriteData
     ''' </summary>
     Public Function ReadParameters(ByRef mydep As Parametri, ByRef Buf() As Byte, ByRef ix As Integer, ByVal targetRead As String, ByVal banco As Integer, Optional ByVal nblk As Integer = 0) As Boolean
         Dim j As Integer = 0
-        Dim clen() As Byte
-        Dim chk As UInteger
-        Dim lenght As UInteger
         Dim bTmp() As Byte
         Dim ln As Integer
 
@@ -2342,7 +2333,6 @@ Public Class ReadWriteData
     Private Sub Inizializza()
         Dim CRC32 As Long
         Dim i As Integer, j As Integer
-        Dim iLookup As Integer
         Const lval As Long = &HEDB88320
 
         ' ReDim takes the upper bound, so the array has 257 entries; the loop fills 0 to 255 and

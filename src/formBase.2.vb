@@ -48,8 +48,6 @@ Partial Public Class formBase
             For Each s As Object In Serial.myComList
                 If s.ToString() = Serial.SavedPortName Then
 
-                    Dim pippo As String = s.ToString()
-
                     If typeCom = typeSerial.locale Then
                         lbl_Warning.Text += "Ultima porta utilizzata: " + s.ToString() + " "
                     Else
@@ -558,7 +556,6 @@ Partial Public Class formBase
                     'ottengo la firma
                     If buf.Length >= 1000 Then
                         Dim tmpPreText(50) As Byte
-                        Dim i As Integer
                         Dim VersioneFirmware As String
 
                         ' Only a reply carrying this marker at offset 4 can set PocketNew. 35
