@@ -312,7 +312,7 @@ Partial Public Class formBase
 	End Sub
 
 
-	Private Sub nflkLswLog_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lswLog.SelectedIndexChanged, lswMyEv.SelectedIndexChanged
+	Private Sub lswLog_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lswLog.SelectedIndexChanged, lswMyEv.SelectedIndexChanged
 		Dim lat As String
 		Dim lon As String
 
