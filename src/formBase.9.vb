@@ -343,8 +343,8 @@ Partial Public Class formBase
             TimerWrFlash.Interval = 4000
             ' Skip loop. errorTransfer becomes True as soon as the current block holds a byte
             ' other than FF, and that block is then sent below. A block that is all FF is not sent
-            ' at all; the number moves on in the send order. If the number passes the last block, only the end
-            ' frame goes out. The progress bar moves for every skipped block too.
+            ' at all; the number moves on in the send order. If the number passes the last block,
+            ' only the end frame goes out. The progress bar moves for every skipped block too.
             While (Not errorTransfer)
                 For i = 0 To 1535
                     bufSend(6 + i) = bufFirmware(i + (BloccoFlash * 1536))
