@@ -406,7 +406,7 @@ Public Class clsComPort
                 If Not (SelectedPort.IsOpen) Or PortChanged Then
 
                     If (SelectedPort.IsOpen) Then
-                        SelectedPort.Close()
+                        Me.CloseComPort(SelectedPort)
                     End If
                     ' With ASCII encoding, WriteLine sends characters above 127 as '?'.
                     SelectedPort.Encoding = System.Text.Encoding.ASCII
