@@ -27,10 +27,10 @@ Public Class formHandleDB
   Public Sub New(ByVal namedb As String, ByVal nametab As String)
 
     InitializeComponent()
-    ' A String compared with Nothing is also True when it is empty, so an empty name disposes the
-    ' form here.
+    ' A String compared with Nothing is also True when it is empty. An empty name leaves the form
+    ' unset, and Load then asks to check the names.
     If namedb = Nothing Or nametab = Nothing Then
-      Me.Dispose()
+      Exit Sub
     Else
       lblDB.Text = namedb
       tabSelect = nametab

@@ -88,6 +88,11 @@ Public Class ArchivioTest
 
             p.UiAsync(Sub() db.btnCheckRecord.PerformClick())
             Programma.Messaggio("Il record non esiste!", DialogResult.OK)
+
+            ' A window made with no table name opens and asks for the names to be checked.
+            p.UiAsync(Sub() Call New MelteTra.formHandleDB("PKTGprs.mdb", "").Show())
+            Programma.Messaggio("Controllare il nome del database", DialogResult.OK)
+            Assert.NotNull(Programma.Aperta(Of MelteTra.formHandleDB)(Function(f) f IsNot db))
         End Using
     End Sub
 
